@@ -524,6 +524,336 @@ Partial Public Class DDS4DataSet
             End Set
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResGun() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResGunColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResGun' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResGunColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResFire() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResFireColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResFire' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResFireColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResIce() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResIceColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResIce' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResIceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResElectric() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResElectricColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResElectric' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResElectricColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResImpact() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResImpactColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResImpact' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResImpactColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResHoly() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResHolyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResHoly' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResHolyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResGrudge() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResGrudgeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResGrudge' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResGrudgeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResPoison() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResPoisonColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResPoison' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResPoisonColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResPanic() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResPanicColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResPanic' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResPanicColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResSleep() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResSleepColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResSleep' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResSleepColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResBind() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResBindColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResBind' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResBindColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ResCold() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.ResColdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'ResCold' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.ResColdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AttackAttribute() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.AttackAttributeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'AttackAttribute' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.AttackAttributeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AttackValue() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.AttackValueColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'AttackValue' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.AttackValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MinAttackCount() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.MinAttackCountColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'MinAttackCount' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.MinAttackCountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MaxAttackCount() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.MaxAttackCountColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'MaxAttackCount' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.MaxAttackCountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AttackCount() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.AttackCountColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'AttackCount' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.AttackCountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property AttackRange() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDevils.AttackRangeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Devils' にある列 'AttackRange' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDevils.AttackRangeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SkillA1() As String
+            Get
+                If Me.IsNull(Me.tableDevils.SkillA1Column) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableDevils.SkillA1Column),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableDevils.SkillA1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SkillA2() As String
+            Get
+                If Me.IsNull(Me.tableDevils.SkillA2Column) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableDevils.SkillA2Column),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableDevils.SkillA2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SkillA3() As String
+            Get
+                If Me.IsNull(Me.tableDevils.SkillA3Column) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableDevils.SkillA3Column),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableDevils.SkillA3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property SkillA4() As String
+            Get
+                If Me.IsNull(Me.tableDevils.SkillA4Column) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableDevils.SkillA4Column),String)
+                End If
+            End Get
+            Set
+                Me(Me.tableDevils.SkillA4Column) = value
+            End Set
+        End Property
+        
     End Class
     
 End Class

@@ -7,6 +7,131 @@ Partial Public Class DDS4DataSet
     Partial Public Class SkillsRow
         Inherits Global.System.Data.DataRow
         
+        Private tableSkills As SkillsDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSkills = CType(Me.Table,SkillsDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ID() As Integer
+            Get
+                Return CType(Me(Me.tableSkills.IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableSkills.IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Name() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.NameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'Name' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.NameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Cost() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.CostColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'Cost' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.CostColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Type() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.TypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'Type' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.TypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Attribute() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.AttributeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'Attribute' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.AttributeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IsPrivate() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.IsPrivateColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'IsPrivate' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.IsPrivateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property IsDLC() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.IsDLCColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'IsDLC' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.IsDLCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Rank() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkills.RankColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'Skills' にある列 'Rank' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkills.RankColumn) = value
+            End Set
+        End Property
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetSkillPluginRows() As SkillPluginRow()
@@ -624,6 +749,36 @@ Partial Public Class DDS4DataSet
             End Get
             Set
                 Me(Me.tableSkillChange.InputRankColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property OutputRank() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillChange.OutputRankColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillChange' にある列 'OutputRank' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillChange.OutputRankColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property RankMove() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableSkillChange.RankMoveColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("テーブル 'SkillChange' にある列 'RankMove' の値は DBNull です。", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSkillChange.RankMoveColumn) = value
             End Set
         End Property
         
