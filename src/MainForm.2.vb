@@ -11,6 +11,8 @@ Partial Public Class MainForm
 
         ' DBの初期化
         InitializeDB()
+        ' InitializeDB closes the form when the load is stopped or fails.
+        If Me.IsDisposed Then Return
 
         ' フォームサイズの読み込み
         Me.Size = My.Settings.MainFormSize

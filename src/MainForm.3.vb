@@ -67,6 +67,8 @@ Partial Public Class MainForm
 
 
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' A close from InitializeDB's cancel or error branch comes before the child forms exist.
+        If Me.ResultForm Is Nothing Then Return
         ' Nothing is written to disk until Save runs at the end.
         My.Settings.FirstLoading = True
         My.Settings.MainFormSize = Me.Size
@@ -162,6 +164,7 @@ Partial Public Class MainForm
             Me.SetSkillPluginTable(Path.Combine(My.Application.Info.DirectoryPath, "csv\pskill.csv"))
             Me.SetUnitErrorTable(Path.Combine(My.Application.Info.DirectoryPath, "csv\error.csv"))
             Me.SetHpMpTable(Path.Combine(My.Application.Info.DirectoryPath, "csv\hpmp.csv"))
+            e.Cancel = bw.CancellationPending
         Catch ex As Exception
             ' InitializeDB shows this message when the dialog returns Abort. The first failing
             ' loader stops all the loaders after it.

@@ -55,6 +55,7 @@ Partial Class ProgressForm
         Me.StopButton.TabIndex = 2
         Me.StopButton.Text = "中止"
         Me.StopButton.UseVisualStyleBackColor = True
+        Me.BackgroundWorker1.WorkerSupportsCancellation = True
         '
         'ProgressForm
         '

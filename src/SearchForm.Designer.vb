@@ -1134,6 +1134,7 @@ Partial Class SearchForm
         'LockedCheckedListBox
         '
         Me.LockedCheckedListBox.CheckOnClick = True
+        Me.LockedCheckedListBox.DisplayMember = "Name"
         Me.LockedCheckedListBox.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.LockedCheckedListBox.FormattingEnabled = True
         Me.LockedCheckedListBox.Location = New System.Drawing.Point(6, 6)
