@@ -169,8 +169,7 @@ Partial Public Class MainForm
             ' InitializeDB shows this message when the dialog returns Abort. The first failing
             ' loader stops all the loaders after it.
             Me.ProgressForm.Error = ex
-            MessageBox.Show(ex.Message, My.Application.Info.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Close()
+            Throw
         End Try
     End Sub
     Private Sub SetRaceList()

@@ -13,17 +13,32 @@ Public Class Loading
     End Sub
 
     <Fact>
-    Public Sub BadRowStopsTheLoadNamingFileRowAndField()
-        Using f As DDS4DB.MainForm = StartMainForm()
-            Dim ex As Exception = Assert.ThrowsAny(Of Exception)(Sub() RunLoader(f, "SetDevilsTable", "bad.csv", DevilsHeader,
-                DevilLine("女神", "A", 20, 300, 100, "10,10,10,10,10", 1, 1),
-                DevilLine("女神", "B", 21, 300, 100, "10,x,10,10,10", 1, 1),
-                DevilLine("女神", "C", 22, 300, 100, "10,10,10,10,10", 1, 1)))
-            Assert.Equal("bad.csv の3行目(女神 B)の技が不正な値です。", ex.Message)
-            ' Rows before the bad one stay, the rest are not read.
-            Assert.Equal(1, f.MainDataSet.Devils.Count)
-            f.Close()
-        End Using
+    Public Sub BadRowEndsTheStartUpWithOneMessageNamingFileRowAndField()
+        Dim file As String = Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location), "csv", "devils.csv")
+        Dim original As Byte() = IO.File.ReadAllBytes(file)
+        Dim sjis As Text.Encoding = Text.Encoding.GetEncoding("Shift_JIS")
+        Dim lines As String() = IO.File.ReadAllLines(file, sjis)
+        Dim fields As String() = lines(5).Split(","c)
+        fields(6) = "abc"
+        lines(5) = String.Join(",", fields)
+        IO.File.WriteAllLines(file, lines, sjis)
+        Dim messages As New List(Of String)
+        Dim f As New DDS4DB.MainForm()
+        Try
+            WhileModal(Function(fo) fo.GetType().Name = "MessageBoxForm",
+                       Sub(fo)
+                           messages.Add(CStr(fo.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(fo)))
+                           fo.Close()
+                       End Sub,
+                       Sub() f.Show())
+        Finally
+            IO.File.WriteAllBytes(file, original)
+        End Try
+        Assert.Equal({"devils.csv の6行目(" & fields(0) & " " & fields(1) & ")のHPが不正な値です。"}, messages)
+        Assert.True(f.IsDisposed)
+        ' Rows before the bad one stay; the rest, and the loaders after it, are not read.
+        Assert.Equal(4, f.MainDataSet.Devils.Count)
+        Assert.Equal(0, f.MainDataSet.Skills.Count)
     End Sub
 
     <Fact>
