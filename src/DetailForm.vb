@@ -19,8 +19,9 @@ Public Class DetailForm
         InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        Me.Width = 268
-        Me.Height = 303
+        ' The designed client area, 262x275 at the designer's 6x12 font, at the scale the
+        ' controls were laid out with.
+        Me.ClientSize = New Size(CInt(262 * Me.CurrentAutoScaleDimensions.Width / 6), CInt(275 * Me.CurrentAutoScaleDimensions.Height / 12))
 
         Me._unlocked = New Label() {Me.SkillA1Label, Me.SkillA2Label, Me.SkillA3Label, Me.SkillA4Label}
         Me._locked = New Label() {Me.SkillB1Label, Me.SkillB2Label, Me.SkillB3Label, Me.SkillB4Label}

@@ -75,6 +75,18 @@ Public Class DevilJobs
     End Sub
 
     <Fact>
+    Public Sub DetailWindowsHoldAllTheirLabels()
+        Using f As DDS4DB.MainForm = StartMainForm()
+            For Each d As DDS4DB.DetailForm In {f.DetailForm, f.HeroDetailForm}
+                For Each c As Control In d.Controls
+                    Assert.True(d.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString() & " " & d.ClientSize.ToString())
+                Next
+            Next
+            f.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ColumnMenuHidesAndShowsItsColumns()
         Using f As DDS4DB.MainForm = StartMainForm()
             Dim r As DDS4DB.ResultForm = f.ResultForm
