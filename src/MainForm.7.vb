@@ -108,15 +108,15 @@ Partial Public Class MainForm
                 Next
                 For Each HpMp As DDS4DataSet.HpMpRow In updatedata
                     If HpMp.HPRate > 0 Then
-                        ' Turns a boosted report back into a base value: HP/(100+HPRate)*100,
+                        ' Turns a boosted report back into a base value: HP*100/(100+HPRate),
                         ' rounded up. For example, 331 at rate 10 gives 300.9, which becomes 301.
-                        Dim hp As Integer = CInt(Math.Ceiling(HpMp.HP / (100 + HpMp.HPRate) * 100))
+                        Dim hp As Integer = CInt(Math.Ceiling(HpMp.HP * 100 / (100 + HpMp.HPRate)))
                         If Not hplist.Contains(hp) And Not hpTmp.Contains(hp) Then
                             hpTmp.Add(hp)
                         End If
                     End If
                     If HpMp.MPRate > 0 Then
-                        Dim mp As Integer = CInt(Math.Ceiling(HpMp.MP / (100 + HpMp.MPRate) * 100))
+                        Dim mp As Integer = CInt(Math.Ceiling(HpMp.MP * 100 / (100 + HpMp.MPRate)))
                         If Not mplist.Contains(mp) And Not mpTmp.Contains(mp) Then
                             mpTmp.Add(mp)
                         End If

@@ -86,7 +86,7 @@ Public Class WikiExports
         Dim lines As String() = Export(Function(f) f.WikiHpMpToolStripMenuItem, "HPMP.txt")
         Dim csv As String() = IO.File.ReadAllLines(Path.Combine(WikiFolder, "HPMP.csv"), Text.Encoding.GetEncoding("Shift_JIS"))
         Assert.Equal({"#region(close,大天使～妖樹)", "#region(close,魔神～妖虫)", "#region(close,破壊神～幽鬼)", "#region(close,精霊～屍鬼)"}, lines.Where(Function(l) l.StartsWith("#region")))
-        Assert.Equal("報告された悪魔は 4/233=1.7% です。", lines.Last())
+        Assert.Equal("報告された悪魔は 5/233=2.1% です。", lines.Last())
         Using f As DDS4DB.MainForm = StartMainForm()
             Dim cell = Function(name As String) As String
                            Dim d As DevilsRow = f.MainDataSet.Devils.FindByName(name)
@@ -96,6 +96,8 @@ Public Class WikiExports
             Assert.Contains(lines, Function(l) l.EndsWith(cell("ピクシー") & "BGCOLOR(#ffe):RIGHT:60|BGCOLOR(#efd):RIGHT:" & f.MainDataSet.Devils.FindByName("ピクシー").MP & "|BGCOLOR(#efd):RIGHT:40|"))
             ' 331 at +10% is 301 before the boost.
             Assert.Contains(lines, Function(l) l.EndsWith(cell("ジャックフロスト") & "BGCOLOR(#ffe):RIGHT:(301)|BGCOLOR(#efd):RIGHT:" & f.MainDataSet.Devils.FindByName("ジャックフロスト").MP & "|BGCOLOR(#efd):RIGHT:100|"))
+            ' An exact multiple stays exact: 484 and 242 at +10% are 440 and 220, not 441 and 221.
+            Assert.Contains(lines, Function(l) l.EndsWith(cell("ガロット") & "BGCOLOR(#ffe):RIGHT:440|BGCOLOR(#efd):RIGHT:" & f.MainDataSet.Devils.FindByName("ガロット").MP & "|BGCOLOR(#efd):RIGHT:220|"))
             Dim cerberus As DevilsRow = f.MainDataSet.Devils.FindByName("ケルベロス")
             Assert.Contains(lines, Function(l) l.EndsWith(cell("ケルベロス") & "BGCOLOR(#ffe):RIGHT:COLOR(red):600&br()620|BGCOLOR(#efd):RIGHT:" & cerberus.MP & "|BGCOLOR(#efd):RIGHT:250|"))
             ' The csv drops every parenthesis, those of &br() too.
