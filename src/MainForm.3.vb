@@ -12,57 +12,61 @@ Partial Public Class MainForm
     Private Sub Test()
         ' False overwrites the file instead of appending to it.
         Dim sw As New StreamWriter("C:\dds4.txt", False)
-        Dim zenshoData As New Zensho(MainDataSet.Skills)
-        For Each devil As DDS4DataSet.DevilsRow In MainDataSet.Devils
-            Dim zdevil As Zensho.ZenshoRow = zenshoData.Item(devil.Name)
-            Dim sb As New StringBuilder
-            If devil.Lv <> zdevil.Lv Then
-                sb.AppendLine(vbTab & "Lv: " & devil.Lv & " > " & zdevil.Lv)
-            End If
-            If devil.STR <> zdevil.STR Then
-                sb.AppendLine(vbTab & "力: " & devil.STR & " > " & zdevil.STR)
-            End If
-            If devil.DEX <> zdevil.DEX Then
-                sb.AppendLine(vbTab & "技: " & devil.DEX & " > " & zdevil.DEX)
-            End If
-            If devil.INT <> zdevil.INT Then
-                sb.AppendLine(vbTab & "魔: " & devil.INT & " > " & zdevil.INT)
-            End If
-            If devil.AGI <> zdevil.AGI Then
-                sb.AppendLine(vbTab & "速: " & devil.AGI & " > " & zdevil.AGI)
-            End If
-            If devil.LUC <> zdevil.LUC Then
-                sb.AppendLine(vbTab & "運: " & devil.LUC & " > " & zdevil.LUC)
-            End If
-            'スキル
-            Dim sk As DataRow() = MainDataSet.DevilSkill.Select("Name = '" & devil.Name & "' AND Lv = 0")
-            Dim skdif As Boolean = False
-            ' A different count marks the skills as different without comparing the names.
-            If sk.Length <> zdevil.Skill.Length Then
-                skdif = True
-            Else
-                For i As Integer = 0 To sk.Length - 1
-                    Dim skr As DDS4DataSet.DevilSkillRow = DirectCast(sk(i), DDS4DataSet.DevilSkillRow)
-                    ' The comparison is by position, so the same skills in a different order count
-                    ' as different.
-                    If skr.Skill <> zdevil.Skill(i) Then
-                        skdif = True
-                    End If
-                Next
-            End If
-            If skdif Then
-                For i As Integer = 0 To sk.Length - 1
-                    Dim skr As DDS4DataSet.DevilSkillRow = DirectCast(sk(i), DDS4DataSet.DevilSkillRow)
-                    sb.AppendLine(vbTab & skr.Skill & " > " & zdevil.Skill(i))
-                Next
-            End If
-            ' A devil is written only when at least one difference was found.
-            If sb.Length > 0 Then
-                sw.WriteLine(devil.Race & " " & devil.Name)
-                sw.WriteLine(sb.ToString)
-            End If
-        Next
-        sw.Close()
+        Try
+            Dim zenshoData As New Zensho(MainDataSet.Skills)
+            For Each devil As DDS4DataSet.DevilsRow In MainDataSet.Devils
+                Dim zdevil As Zensho.ZenshoRow = zenshoData.Item(devil.Name)
+                Dim sb As New StringBuilder
+                If devil.Lv <> zdevil.Lv Then
+                    sb.AppendLine(vbTab & "Lv: " & devil.Lv & " > " & zdevil.Lv)
+                End If
+                If devil.STR <> zdevil.STR Then
+                    sb.AppendLine(vbTab & "力: " & devil.STR & " > " & zdevil.STR)
+                End If
+                If devil.DEX <> zdevil.DEX Then
+                    sb.AppendLine(vbTab & "技: " & devil.DEX & " > " & zdevil.DEX)
+                End If
+                If devil.INT <> zdevil.INT Then
+                    sb.AppendLine(vbTab & "魔: " & devil.INT & " > " & zdevil.INT)
+                End If
+                If devil.AGI <> zdevil.AGI Then
+                    sb.AppendLine(vbTab & "速: " & devil.AGI & " > " & zdevil.AGI)
+                End If
+                If devil.LUC <> zdevil.LUC Then
+                    sb.AppendLine(vbTab & "運: " & devil.LUC & " > " & zdevil.LUC)
+                End If
+                'スキル
+                Dim sk As DataRow() = MainDataSet.DevilSkill.Select("Name = '" & devil.Name & "' AND Lv = 0")
+                Dim skdif As Boolean = False
+                ' A different count marks the skills as different without comparing the names.
+                If sk.Length <> zdevil.Skill.Length Then
+                    skdif = True
+                Else
+                    For i As Integer = 0 To sk.Length - 1
+                        Dim skr As DDS4DataSet.DevilSkillRow = DirectCast(sk(i), DDS4DataSet.DevilSkillRow)
+                        ' The comparison is by position, so the same skills in a different order count
+                        ' as different.
+                        If skr.Skill <> zdevil.Skill(i) Then
+                            skdif = True
+                        End If
+                    Next
+                End If
+                If skdif Then
+                    For i As Integer = 0 To sk.Length - 1
+                        Dim skr As DDS4DataSet.DevilSkillRow = DirectCast(sk(i), DDS4DataSet.DevilSkillRow)
+                        ' Past the end of the compendium's shorter list the right side stays empty.
+                        sb.AppendLine(vbTab & skr.Skill & " > " & If(i < zdevil.Skill.Length, zdevil.Skill(i), ""))
+                    Next
+                End If
+                ' A devil is written only when at least one difference was found.
+                If sb.Length > 0 Then
+                    sw.WriteLine(devil.Race & " " & devil.Name)
+                    sw.WriteLine(sb.ToString)
+                End If
+            Next
+        Finally
+            sw.Close()
+        End Try
     End Sub
 
 

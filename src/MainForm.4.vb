@@ -478,12 +478,15 @@ Partial Public Class MainForm
         Parser.HasFieldsEnclosedInQuotes = True
         ' Trimming lets " 12" pass the digit-only checks.
         Parser.TrimWhiteSpace = True
-        While Not Parser.EndOfData
-            ' ReadFields returns as many fields as each line has, so each caller checks the count
-            ' per row.
-            Result.Add(Parser.ReadFields())
-        End While
-        Parser.Close()
+        Try
+            While Not Parser.EndOfData
+                ' ReadFields returns as many fields as each line has, so each caller checks the count
+                ' per row.
+                Result.Add(Parser.ReadFields())
+            End While
+        Finally
+            Parser.Close()
+        End Try
         Return Result.ToArray()
     End Function
 

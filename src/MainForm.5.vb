@@ -370,10 +370,11 @@ Partial Public Class MainForm
         For Each targetname As String In targets
             If Me.MainDataSet.Devils.Select("Name = '" + targetname + "'").Length = 0 Then
                 Console.WriteLine("全書DBに存在しない名前：" + targetname)
+                Continue For
             End If
             ' Target names must be unique, since Add throws on a repeated key. A name missing from
-            ' Devils is only logged here, while the output loop takes the first Devils match for
-            ' every key.
+            ' Devils is logged and left out, so the output loop finds a Devils match for every
+            ' key.
             skillDict.Add(targetname, New SortedDictionary(Of Integer, SortedDictionary(Of Integer, String)))
         Next targetname
 
@@ -405,102 +406,105 @@ Partial Public Class MainForm
 
 
         writer = New StreamWriter(OutputFile)
+        Try
 
-        pageHeaderSkill = "|~種族|~名前(Lv)|~スキル|~R|"
+            pageHeaderSkill = "|~種族|~名前(Lv)|~スキル|~R|"
 
-        lastrace = ""
-        lastdevil = ""
-        ' A region opens at the first devil of 妖鳥, 妖精, 堕天使 and フード. Keys must therefore arrive
-        ' grouped by race, with these four starting groups in this order. Devils before the first
-        ' 妖鳥 fall outside any region, and the last region is closed after the loop.
-        For Each tmpString In skillDict.Keys
-            rowDevil = CType(Me.MainDataSet.Devils.Select("Name = '" + tmpString + "'")(0), DDS4DataSet.DevilsRow)
-            If lastrace <> rowDevil.Race Then
-                If rowDevil.Race = "妖鳥" Then
-                    writer.WriteLine("#region(close,大天使～妖樹)")
-                    writer.WriteLine(pageHeaderSkill)
-                ElseIf rowDevil.Race = "妖精" Then
-                    writer.WriteLine("#endregion")
-                    writer.WriteLine("#region(close,魔神～妖虫)")
-                    writer.WriteLine(pageHeaderSkill)
-                ElseIf rowDevil.Race = "堕天使" Then
-                    writer.WriteLine("#endregion")
-                    writer.WriteLine("#region(close,破壊神～幽鬼)")
-                    writer.WriteLine(pageHeaderSkill)
-                ElseIf rowDevil.Race = "フード" Then
-                    writer.WriteLine("#endregion")
-                    writer.WriteLine("#region(close,精霊～屍鬼)")
-                    writer.WriteLine(pageHeaderSkill)
+            lastrace = ""
+            lastdevil = ""
+            ' A region opens at the first devil of 妖鳥, 妖精, 堕天使 and フード. Keys must therefore arrive
+            ' grouped by race, with these four starting groups in this order. Devils before the first
+            ' 妖鳥 fall outside any region, and the last region is closed after the loop.
+            For Each tmpString In skillDict.Keys
+                rowDevil = CType(Me.MainDataSet.Devils.Select("Name = '" + tmpString + "'")(0), DDS4DataSet.DevilsRow)
+                If lastrace <> rowDevil.Race Then
+                    If rowDevil.Race = "妖鳥" Then
+                        writer.WriteLine("#region(close,大天使～妖樹)")
+                        writer.WriteLine(pageHeaderSkill)
+                    ElseIf rowDevil.Race = "妖精" Then
+                        writer.WriteLine("#endregion")
+                        writer.WriteLine("#region(close,魔神～妖虫)")
+                        writer.WriteLine(pageHeaderSkill)
+                    ElseIf rowDevil.Race = "堕天使" Then
+                        writer.WriteLine("#endregion")
+                        writer.WriteLine("#region(close,破壊神～幽鬼)")
+                        writer.WriteLine(pageHeaderSkill)
+                    ElseIf rowDevil.Race = "フード" Then
+                        writer.WriteLine("#endregion")
+                        writer.WriteLine("#region(close,精霊～屍鬼)")
+                        writer.WriteLine(pageHeaderSkill)
+                    End If
                 End If
-            End If
 
-            pageHeaderDevil = ""
-            'スキルが複数ある場合は色を薄桃色に
-            If skillDict.Item(tmpString).Count > 1 Then
-                ' Count is the number of distinct rank groups, not of skills. Several skills at
-                ' one rank leave the row uncoloured.
-                pageHeaderDevil = "BGCOLOR(#fee):"
-                'スキルが一個もない場合は色を灰色に
-            ElseIf skillDict.Item(tmpString).Count = 0 Then
-                pageHeaderDevil = "BGCOLOR(#eee):"
-            End If
-
-            If skillDict.Item(tmpString).Count = 0 Then
-                If rowDevil.Race <> lastrace Then
-                    writer.Write("|CENTER:" + rowDevil.Race)
-                Else
-                    writer.Write("|~")
+                pageHeaderDevil = ""
+                'スキルが複数ある場合は色を薄桃色に
+                If skillDict.Item(tmpString).Count > 1 Then
+                    ' Count is the number of distinct rank groups, not of skills. Several skills at
+                    ' one rank leave the row uncoloured.
+                    pageHeaderDevil = "BGCOLOR(#fee):"
+                    'スキルが一個もない場合は色を灰色に
+                ElseIf skillDict.Item(tmpString).Count = 0 Then
+                    pageHeaderDevil = "BGCOLOR(#eee):"
                 End If
-                writer.Write("|" + pageHeaderDevil + rowDevil.Name + "(" + CStr(rowDevil.Lv) + ")")
-                ' A devil with no plugin skills still gets empty, grey skill and rank cells.
-                writer.Write("|" + pageHeaderDevil)
-                writer.Write("|" + pageHeaderDevil)
-                writer.Write("|" + vbCrLf)
-            Else
-                For Each tmpInteger In skillDict.Item(tmpString).Keys
-                    ' After the first row of a race or devil, "|~" merges the cell with the one
-                    ' above. lastrace and lastdevil are updated inside this loop, so a devil's
-                    ' later rank rows merge too.
+
+                If skillDict.Item(tmpString).Count = 0 Then
                     If rowDevil.Race <> lastrace Then
                         writer.Write("|CENTER:" + rowDevil.Race)
                     Else
                         writer.Write("|~")
                     End If
-                    If rowDevil.Name <> lastdevil Then
-                        writer.Write("|" + pageHeaderDevil + rowDevil.Name + "(" + CStr(rowDevil.Lv) + ")")
-                    Else
-                        writer.Write("|~")
-                    End If
-
-                    isExist = True
-                    For Each tmpString2 As String In skillDict.Item(tmpString).Item(tmpInteger).Values
-                        If isExist Then
-                            writer.Write("|" + pageHeaderDevil)
-                            isExist = False
-                        Else
-                            writer.Write("&br()")
-                        End If
-                        writer.Write(tmpString2)
-                    Next tmpString2
-                    ' Only rank 0 prints "？". Rankless skills were mapped to 99 above and print
-                    ' 99.
-                    If tmpInteger > 0 Then
-                        writer.Write("|" + pageHeaderDevil + "RIGHT:" + CStr(tmpInteger))
-                    Else
-                        writer.Write("|" + pageHeaderDevil + "RIGHT:？")
-                    End If
+                    writer.Write("|" + pageHeaderDevil + rowDevil.Name + "(" + CStr(rowDevil.Lv) + ")")
+                    ' A devil with no plugin skills still gets empty, grey skill and rank cells.
+                    writer.Write("|" + pageHeaderDevil)
+                    writer.Write("|" + pageHeaderDevil)
                     writer.Write("|" + vbCrLf)
+                Else
+                    For Each tmpInteger In skillDict.Item(tmpString).Keys
+                        ' After the first row of a race or devil, "|~" merges the cell with the one
+                        ' above. lastrace and lastdevil are updated inside this loop, so a devil's
+                        ' later rank rows merge too.
+                        If rowDevil.Race <> lastrace Then
+                            writer.Write("|CENTER:" + rowDevil.Race)
+                        Else
+                            writer.Write("|~")
+                        End If
+                        If rowDevil.Name <> lastdevil Then
+                            writer.Write("|" + pageHeaderDevil + rowDevil.Name + "(" + CStr(rowDevil.Lv) + ")")
+                        Else
+                            writer.Write("|~")
+                        End If
 
-                    lastrace = rowDevil.Race
-                    lastdevil = rowDevil.Name
-                Next tmpInteger
-            End If
-            lastrace = rowDevil.Race
-            lastdevil = rowDevil.Name
-        Next tmpString
-        writer.WriteLine("#endregion")
+                        isExist = True
+                        For Each tmpString2 As String In skillDict.Item(tmpString).Item(tmpInteger).Values
+                            If isExist Then
+                                writer.Write("|" + pageHeaderDevil)
+                                isExist = False
+                            Else
+                                writer.Write("&br()")
+                            End If
+                            writer.Write(tmpString2)
+                        Next tmpString2
+                        ' Only rank 0 prints "？". Rankless skills were mapped to 99 above and print
+                        ' 99.
+                        If tmpInteger > 0 Then
+                            writer.Write("|" + pageHeaderDevil + "RIGHT:" + CStr(tmpInteger))
+                        Else
+                            writer.Write("|" + pageHeaderDevil + "RIGHT:？")
+                        End If
+                        writer.Write("|" + vbCrLf)
 
-        writer.Close()
+                        lastrace = rowDevil.Race
+                        lastdevil = rowDevil.Name
+                    Next tmpInteger
+                End If
+                lastrace = rowDevil.Race
+                lastdevil = rowDevil.Name
+            Next tmpString
+            writer.WriteLine("#endregion")
+
+        Finally
+            writer.Close()
+        End Try
     End Sub
 
 End Class

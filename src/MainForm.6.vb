@@ -230,362 +230,371 @@ Partial Public Class MainForm
             My.Computer.FileSystem.CreateDirectory(IO.Path.GetDirectoryName(file))
         End If
         Dim sw As New System.IO.StreamWriter(file)
+        Try
 
-        'エラー専用悪魔
-        Dim rows As DataRow() = MainDataSet.Devils.Select( _
-                "IsError = TRUE", _
-                "ID ASC")
-        sw.WriteLine("【合体エラー専用悪魔】")
-        sw.WriteLine("|~種族|~Lv|~名前|~スカウト|")
-        Dim beforeRace As String = ""
-        For Each row As DDS4DataSet.DevilsRow In rows
-            sw.WriteLine( _
-                    "|" & IIf(row.Race <> beforeRace, row.Race, "~") & _
-                    "|RIGHT:" & row.Lv & _
-                    "|" & row.Name & _
-                    "||")
-            beforeRace = row.Race
-        Next
-        sw.WriteLine()
+            'エラー専用悪魔
+            Dim rows As DataRow() = MainDataSet.Devils.Select( _
+                    "IsError = TRUE", _
+                    "ID ASC")
+            sw.WriteLine("【合体エラー専用悪魔】")
+            sw.WriteLine("|~種族|~Lv|~名前|~スカウト|")
+            Dim beforeRace As String = ""
+            For Each row As DDS4DataSet.DevilsRow In rows
+                sw.WriteLine( _
+                        "|" & IIf(row.Race <> beforeRace, row.Race, "~") & _
+                        "|RIGHT:" & row.Lv & _
+                        "|" & row.Name & _
+                        "||")
+                beforeRace = row.Race
+            Next
+            sw.WriteLine()
 
-        'エラー
-        Dim sorteds As New SortedDictionary(Of String, DDS4DataSet.UnitErrorRow)
-        Dim succeccCount As Integer = 0
-        Dim unknownCount As Integer = 0
-        Dim slimeCount As Integer = 0
-        Dim errorMessages As New List(Of String)
-        Dim normans As New List(Of DDS4DataSet.DevilsRow)
-        For i As Integer = 0 To MainDataSet.UnitError.Rows.Count - 1
-            Dim unit As DDS4DataSet.UnitErrorRow = DirectCast( _
-                    MainDataSet.UnitError.Rows(i), _
-                    DDS4DataSet.UnitErrorRow)
-            ' Every material and result name must exist in Devils. An empty Select result makes
-            ' (0) throw and stops the report midway.
-            Dim a As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & unit.MaterialA & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim b As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & unit.MaterialB & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim normal As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & unit.NResult & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim entity As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & unit.EResult & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            ' The branches are tested in this order, so a 英傑 result is group 0 even if its level
-            ' is below the intended one. Only rows that fall through to group 2 can join the Norn
-            ' tally. This must stay in step with the grouping in the second loop, or region
-            ' headers stop following the sort order.
-            Dim sortNum As Integer = 2
-            If entity.Race = "英傑" Then
-                sortNum = 0
-                If unit.IsRate Then succeccCount += 1
-            ElseIf entity.Race = "屍鬼" Then
-                sortNum = 1
-                unknownCount += 1
-            ElseIf entity.Name = "スライム" Then
-                sortNum = 3
-                slimeCount += 1
-            ElseIf normal.Lv > entity.Lv Then
-                sortNum = 3
-                slimeCount += 1
-            ElseIf a.Name = "ノルン" And b.Name = "マッドガッサー" And normal.Name = "ブラックマリア" Then
-                normans.Add(entity)
-            End If
+            'エラー
+            Dim sorteds As New SortedDictionary(Of String, DDS4DataSet.UnitErrorRow)
+            Dim succeccCount As Integer = 0
+            Dim unknownCount As Integer = 0
+            Dim slimeCount As Integer = 0
+            Dim errorMessages As New List(Of String)
+            Dim normans As New List(Of DDS4DataSet.DevilsRow)
+            For i As Integer = 0 To MainDataSet.UnitError.Rows.Count - 1
+                Dim unit As DDS4DataSet.UnitErrorRow = DirectCast( _
+                        MainDataSet.UnitError.Rows(i), _
+                        DDS4DataSet.UnitErrorRow)
+                ' Every material and result name must exist in Devils. An empty Select result makes
+                ' (0) throw and stops the report midway.
+                Dim a As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & unit.MaterialA & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim b As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & unit.MaterialB & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim normal As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & unit.NResult & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim entity As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & unit.EResult & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                ' The branches are tested in this order, so a 英傑 result is group 0 even if its level
+                ' is below the intended one. Only rows that fall through to group 2 can join the Norn
+                ' tally. This must stay in step with the grouping in the second loop, or region
+                ' headers stop following the sort order.
+                Dim sortNum As Integer = 2
+                If entity.Race = "英傑" Then
+                    sortNum = 0
+                    If unit.IsRate Then succeccCount += 1
+                ElseIf entity.Race = "屍鬼" Then
+                    sortNum = 1
+                    unknownCount += 1
+                ElseIf entity.Name = "スライム" Then
+                    sortNum = 3
+                    slimeCount += 1
+                ElseIf normal.Lv > entity.Lv Then
+                    sortNum = 3
+                    slimeCount += 1
+                ElseIf a.Name = "ノルン" And b.Name = "マッドガッサー" And normal.Name = "ブラックマリア" Then
+                    normans.Add(entity)
+                End If
 
-            Dim unitErrorMessage As String = _
-                    "error.csv の" & (i + 2) & "行目の"
-            ' Only the first matching check is reported for each row.
-            If normal.IsSpecial Then
-                errorMessages.Add(unitErrorMessage & "合体予定悪魔が特殊合体の悪魔(" & normal.Name & ")です。")
-            ElseIf normal.IsError Then
-                errorMessages.Add(unitErrorMessage & "合体予定悪魔が合体エラーの悪魔(" & normal.Name & ")です。")
-            ElseIf entity.IsSpecial Then
-                errorMessages.Add(unitErrorMessage & "合体エラー悪魔が特殊合体の悪魔(" & entity.Name & ")です。")
-            End If
-
-            ' Sort key: one digit for the group (0 英傑, 1 屍鬼, 2 ランダム, 3 ハズレ), then 100 minus the
-            ' intended result's level in two digits so higher levels come first, then the error
-            ' result's ID in four digits, then the row index in six digits. Example: group 2, Lv
-            ' 35, ID 12, row 7 gives "2650012000007". For levels 1 to 100 the fixed widths keep
-            ' string order equal to numeric order. The row index keeps keys unique, so Add never
-            ' meets a duplicate.
-            Dim str As String = _
-                    sortNum.ToString & _
-                    (100 - normal.Lv).ToString("00") & _
-                    entity.ID.ToString("0000") & _
-                    i.ToString("000000")
-            sorteds.Add(str, unit)
-        Next
-        ' -1 matches no group, so the first row always writes a region header.
-        Dim beforeSort As Integer = -1
-        Dim beforeAstring As String = ""
-        Dim beforeString As String = ""
-        sw.WriteLine("【合体エラーログ】")
-        sw.Write("現在の''報告率''は")
-        ' Each share divides by all UnitError rows, but the 英傑 count includes only rows with
-        ' IsRate set. Example: 40 rows, 6 英傑 of which 4 are rated, gives 10.0%. With no rows the
-        ' division is 0/0 and yields NaN rather than an exception.
-        sw.Write("、英傑" & (CDbl(succeccCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
-        sw.Write("、屍鬼" & (CDbl(unknownCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
-        sw.Write("、スライム" & (CDbl(slimeCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
-        sw.Write("です(英傑のみ報告された投稿は除外しています)。" & vbCrLf)
-        For Each uato As DDS4DataSet.UnitErrorRow In sorteds.Values
-            Dim a As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & uato.MaterialA & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim b As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & uato.MaterialB & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim normal As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & uato.NResult & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim error_ As DDS4DataSet.DevilsRow = DirectCast( _
-                    MainDataSet.Devils.Select("Name = '" & uato.EResult & "'")(0), _
-                    DDS4DataSet.DevilsRow)
-            Dim afterAString As String = a.Name & b.Name & error_.Name
-            ' Skips a row whose materials and error result equal those of the previous written
-            ' row. Only duplicates that end up adjacent in sort order are dropped.
-            If afterAString = beforeString Then
-                GoTo forContinue
-            End If
-
-            '色表示
-            Dim sortNum As Integer = 2
-            Dim color As String = ""
-            If error_.Race = "英傑" Then
-                sortNum = 0
-                color = "BGCOLOR(#fee):"
-            ElseIf error_.Race = "屍鬼" Then
-                sortNum = 1
-                color = "BGCOLOR(#eff):"
-            ElseIf error_.Name = "スライム" Then
-                sortNum = 3
-                color = "BGCOLOR(#eee):"
-            ElseIf normal.Lv > error_.Lv Then
-                sortNum = 3
-                color = "BGCOLOR(#eee):"
-            End If
-            color = ""
-            ' 英傑 rows sort first, so case 0 opens a region without closing one. Every other case
-            ' closes the previous region before opening its own, and the #endregion after the loop
-            ' closes the last.
-            If sortNum <> beforeSort Then
-                Select Case sortNum
-                    Case 0
-                        '英傑
-                        sw.WriteLine("#region(close,英傑)")
-                    Case 1
-                        '屍鬼
-                        sw.WriteLine("#endregion")
-                        sw.WriteLine("#region(close,屍鬼)")
-                    Case 2
-                        'ランダム
-                        sw.WriteLine("#endregion")
-                        sw.WriteLine("#region(close,ランダム)")
-                    Case 3
-                        'ハズレ
-                        sw.WriteLine("#endregion")
-                        sw.WriteLine("#region(close,ハズレ)")
-                End Select
-                sw.WriteLine("|CENTER:~Lv|CENTER:~素材|CENTER:~平均|>|CENTER:~本来の合体結果|>|CENTER:~合体エラー結果|CENTER:~相対値|CENTER:~ストック状況|")
-            End If
-
-            ' Rows with the same group, report level and materials share their first five cells. A
-            ' lone ~ joins a cell to the one above it in the wiki table.
-            Dim beforeAstringPlus As String = _
-                    sortNum & uato.Lv & _
-                    uato.MaterialA & uato.MaterialB
-            If beforeAstringPlus <> beforeAstring Then
-                sw.Write( _
-                    "|" & color & "RIGHT:" & uato.Lv)
-
-                sw.Write( _
-                    "|" & color & WikiErrorDevilName(a) & "&br()" & WikiErrorDevilName(b))
-
-                ' Floating division: levels 23 and 30 give 26.5.
-                sw.Write( _
-                    "|" & color & "RIGHT:" & ((a.Lv + b.Lv) / 2).ToString("0.0"))
-
+                Dim unitErrorMessage As String = _
+                        "error.csv の" & (i + 2) & "行目の"
+                ' Only the first matching check is reported for each row.
                 If normal.IsSpecial Then
+                    errorMessages.Add(unitErrorMessage & "合体予定悪魔が特殊合体の悪魔(" & normal.Name & ")です。")
+                ElseIf normal.IsError Then
+                    errorMessages.Add(unitErrorMessage & "合体予定悪魔が合体エラーの悪魔(" & normal.Name & ")です。")
+                ElseIf entity.IsSpecial Then
+                    errorMessages.Add(unitErrorMessage & "合体エラー悪魔が特殊合体の悪魔(" & entity.Name & ")です。")
+                End If
+
+                ' Sort key: one digit for the group (0 英傑, 1 屍鬼, 2 ランダム, 3 ハズレ), then 100 minus the
+                ' intended result's level in two digits so higher levels come first, then the error
+                ' result's ID in four digits, then the row index in six digits. Example: group 2, Lv
+                ' 35, ID 12, row 7 gives "2650012000007". For levels 1 to 100 the fixed widths keep
+                ' string order equal to numeric order. The row index keeps keys unique, so Add never
+                ' meets a duplicate.
+                Dim str As String = _
+                        sortNum.ToString & _
+                        (100 - normal.Lv).ToString("00") & _
+                        entity.ID.ToString("0000") & _
+                        i.ToString("000000")
+                sorteds.Add(str, unit)
+            Next
+            ' -1 matches no group, so the first row always writes a region header.
+            Dim beforeSort As Integer = -1
+            Dim beforeAstring As String = ""
+            Dim beforeString As String = ""
+            sw.WriteLine("【合体エラーログ】")
+            sw.Write("現在の''報告率''は")
+            ' Each share divides by all UnitError rows, but the 英傑 count includes only rows with
+            ' IsRate set. Example: 40 rows, 6 英傑 of which 4 are rated, gives 10.0%. With no rows the
+            ' division is 0/0 and yields NaN rather than an exception.
+            sw.Write("、英傑" & (CDbl(succeccCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
+            sw.Write("、屍鬼" & (CDbl(unknownCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
+            sw.Write("、スライム" & (CDbl(slimeCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
+            sw.Write("です(英傑のみ報告された投稿は除外しています)。" & vbCrLf)
+            For Each uato As DDS4DataSet.UnitErrorRow In sorteds.Values
+                Dim a As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & uato.MaterialA & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim b As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & uato.MaterialB & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim normal As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & uato.NResult & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim error_ As DDS4DataSet.DevilsRow = DirectCast( _
+                        MainDataSet.Devils.Select("Name = '" & uato.EResult & "'")(0), _
+                        DDS4DataSet.DevilsRow)
+                Dim afterAString As String = a.Name & b.Name & error_.Name
+                ' Skips a row whose materials and error result equal those of the previous written
+                ' row. Only duplicates that end up adjacent in sort order are dropped.
+                If afterAString = beforeString Then
+                    GoTo forContinue
+                End If
+
+                '色表示
+                Dim sortNum As Integer = 2
+                Dim color As String = ""
+                If error_.Race = "英傑" Then
+                    sortNum = 0
+                    color = "BGCOLOR(#fee):"
+                ElseIf error_.Race = "屍鬼" Then
+                    sortNum = 1
+                    color = "BGCOLOR(#eff):"
+                ElseIf error_.Name = "スライム" Then
+                    sortNum = 3
+                    color = "BGCOLOR(#eee):"
+                ElseIf normal.Lv > error_.Lv Then
+                    sortNum = 3
+                    color = "BGCOLOR(#eee):"
+                End If
+                color = ""
+                ' 英傑 rows sort first, so case 0 opens a region without closing one. Every other case
+                ' closes the previous region, if one is open, before opening its own, and the
+                ' #endregion after the loop closes the last.
+                If sortNum <> beforeSort Then
+                    Select Case sortNum
+                        Case 0
+                            '英傑
+                            sw.WriteLine("#region(close,英傑)")
+                        Case 1
+                            '屍鬼
+                            If beforeSort <> -1 Then sw.WriteLine("#endregion")
+                            sw.WriteLine("#region(close,屍鬼)")
+                        Case 2
+                            'ランダム
+                            If beforeSort <> -1 Then sw.WriteLine("#endregion")
+                            sw.WriteLine("#region(close,ランダム)")
+                        Case 3
+                            'ハズレ
+                            If beforeSort <> -1 Then sw.WriteLine("#endregion")
+                            sw.WriteLine("#region(close,ハズレ)")
+                    End Select
+                    sw.WriteLine("|CENTER:~Lv|CENTER:~素材|CENTER:~平均|>|CENTER:~本来の合体結果|>|CENTER:~合体エラー結果|CENTER:~相対値|CENTER:~ストック状況|")
+                End If
+
+                ' Rows with the same group, report level and materials share their first five cells. A
+                ' lone ~ joins a cell to the one above it in the wiki table.
+                Dim beforeAstringPlus As String = _
+                        sortNum & uato.Lv & _
+                        uato.MaterialA & uato.MaterialB
+                If beforeAstringPlus <> beforeAstring Then
+                    sw.Write( _
+                        "|" & color & "RIGHT:" & uato.Lv)
+
+                    sw.Write( _
+                        "|" & color & WikiErrorDevilName(a) & "&br()" & WikiErrorDevilName(b))
+
+                    ' Floating division: levels 23 and 30 give 26.5.
+                    sw.Write( _
+                        "|" & color & "RIGHT:" & ((a.Lv + b.Lv) / 2).ToString("0.0"))
+
+                    If normal.IsSpecial Then
+                        '特殊
+                        sw.Write( _
+                            "|" & color & "COLOR(red):" & _
+                            normal.Race & " " & _
+                            normal.Name & "&br()(特殊合体)")
+                    Else
+                        sw.Write( _
+                            "|" & color & _
+                            normal.Race & " " & _
+                            normal.Name)
+                    End If
+
+                    sw.Write( _
+                        "|" & color & "RIGHT:" & normal.Lv)
+                Else
+                    ' Five ~ cells: level, materials, average, intended result name, intended result
+                    ' level.
+                    sw.Write("|~")
+                    sw.Write("|~")
+                    sw.Write("|~")
+                    sw.Write("|~")
+                    sw.Write("|~")
+                End If
+
+                If error_.IsSpecial Then
                     '特殊
                     sw.Write( _
                         "|" & color & "COLOR(red):" & _
-                        normal.Race & " " & _
-                        normal.Name & "&br()(特殊合体)")
+                        error_.Race & " " & _
+                        error_.Name & "&br()(特殊合体)")
                 Else
                     sw.Write( _
                         "|" & color & _
-                        normal.Race & " " & _
-                        normal.Name)
+                        error_.Race & " " & _
+                        error_.Name)
                 End If
 
-                sw.Write( _
-                    "|" & color & "RIGHT:" & normal.Lv)
-            Else
-                ' Five ~ cells: level, materials, average, intended result name, intended result
-                ' level.
-                sw.Write("|~")
-                sw.Write("|~")
-                sw.Write("|~")
-                sw.Write("|~")
-                sw.Write("|~")
-            End If
-
-            If normal.IsSpecial Then
-                '特殊
-                sw.Write( _
-                    "|" & color & "COLOR(red):" & _
-                    error_.Race & " " & _
-                    error_.Name & "&br()(特殊合体)")
-            Else
-                sw.Write( _
-                    "|" & color & _
-                    error_.Race & " " & _
-                    error_.Name)
-            End If
-
-            '大きさ
-            If True Then
-                ' No sort expression is given, so bigger and smaller are the next and previous
-                ' non-special rows of the same race in the order Select returns them. error_ must
-                ' be non-special, and its race must have at least two non-special rows, or the
-                ' neighbour index falls outside the array.
-                Dim stocks As DataRow() = MainDataSet.Devils.Select( _
-                        "Race = '" & error_.Race & "' AND " & _
-                        "IsSpecial = FALSE")
-                Dim nowIndex As Integer = -1
-                For ii As Integer = 0 To stocks.Length - 1
-                    If stocks(ii)("Name") = error_.Name Then
-                        nowIndex = ii
-                        Exit For
+                '大きさ
+                If True Then
+                    ' No sort expression is given, so bigger and smaller are the next and previous
+                    ' non-special rows of the same race in the order Select returns them. A special
+                    ' error_, or one alone in its race, has neither.
+                    Dim stocks As DataRow() = MainDataSet.Devils.Select( _
+                            "Race = '" & error_.Race & "' AND " & _
+                            "IsSpecial = FALSE")
+                    Dim nowIndex As Integer = -1
+                    For ii As Integer = 0 To stocks.Length - 1
+                        If stocks(ii)("Name") = error_.Name Then
+                            nowIndex = ii
+                            Exit For
+                        End If
+                    Next
+                    Dim bigger As DDS4DataSet.DevilsRow = Nothing
+                    Dim smaller As DDS4DataSet.DevilsRow = Nothing
+                    If nowIndex = -1 OrElse stocks.Length = 1 Then
+                        '特殊合体、または種族に一体のみ
+                    ElseIf nowIndex = 0 Then
+                        '先頭
+                        bigger = DirectCast(stocks(nowIndex + 1), DDS4DataSet.DevilsRow)
+                    ElseIf nowIndex = stocks.Length - 1 Then
+                        '最後
+                        smaller = DirectCast(stocks(nowIndex - 1), DDS4DataSet.DevilsRow)
+                    Else
+                        '中間
+                        bigger = DirectCast(stocks(nowIndex + 1), DDS4DataSet.DevilsRow)
+                        smaller = DirectCast(stocks(nowIndex - 1), DDS4DataSet.DevilsRow)
                     End If
-                Next
-                Dim bigger As DDS4DataSet.DevilsRow = Nothing
-                Dim smaller As DDS4DataSet.DevilsRow = Nothing
-                If nowIndex = 0 Then
-                    '先頭
-                    bigger = DirectCast(stocks(nowIndex + 1), DDS4DataSet.DevilsRow)
-                ElseIf nowIndex = stocks.Length - 1 Then
-                    '最後
-                    smaller = DirectCast(stocks(nowIndex - 1), DDS4DataSet.DevilsRow)
-                Else
-                    '中間
-                    bigger = DirectCast(stocks(nowIndex + 1), DDS4DataSet.DevilsRow)
-                    smaller = DirectCast(stocks(nowIndex - 1), DDS4DataSet.DevilsRow)
-                End If
 
-                If bigger Is Nothing Then
-                    sw.Write( _
-                                "|" & color & "CENTER:&color(gray){×<}" & _
-                                error_.Lv & _
-                                "&color(gray){<" & smaller.Lv & "}")
-                ElseIf smaller Is Nothing Then
-                    sw.Write( _
-                                "|" & color & "CENTER:&color(gray){" & _
-                                bigger.Lv & "<}" & _
-                                error_.Lv & _
-                                "&color(gray){<×}")
-                Else
-                    sw.Write( _
-                                "|" & color & "CENTER:&color(gray){" & _
-                                bigger.Lv & "<}" & _
-                                error_.Lv & _
-                                "&color(gray){<" & smaller.Lv & "}")
-                End If
-
-                ' A positive difference is shown with a sign: error Lv 42 and intended Lv 38 give
-                ' "+4". Zero and negative values print as they are.
-                Dim val As Integer = error_.Lv - normal.Lv
-                Dim color2 As String = ""
-                If sortNum = 2 Then
-                    '色
-                    Dim bvalue As Integer = 0
-                    Dim nvalue As Integer = error_.Lv
-                    If bigger IsNot Nothing Then
-                        bvalue = bigger.Lv
+                    If bigger Is Nothing AndAlso smaller Is Nothing Then
+                        sw.Write( _
+                                    "|" & color & "CENTER:&color(gray){×<}" & _
+                                    error_.Lv & _
+                                    "&color(gray){<×}")
+                    ElseIf bigger Is Nothing Then
+                        sw.Write( _
+                                    "|" & color & "CENTER:&color(gray){×<}" & _
+                                    error_.Lv & _
+                                    "&color(gray){<" & smaller.Lv & "}")
+                    ElseIf smaller Is Nothing Then
+                        sw.Write( _
+                                    "|" & color & "CENTER:&color(gray){" & _
+                                    bigger.Lv & "<}" & _
+                                    error_.Lv & _
+                                    "&color(gray){<×}")
+                    Else
+                        sw.Write( _
+                                    "|" & color & "CENTER:&color(gray){" & _
+                                    bigger.Lv & "<}" & _
+                                    error_.Lv & _
+                                    "&color(gray){<" & smaller.Lv & "}")
                     End If
-                    ' Only group 2 can turn red. A row stays plain only when bigger.Lv < normal.Lv
-                    ' <= error_.Lv. Example: bigger 35, error 40: intended 38 is plain, 34 or 41
-                    ' is red. With no bigger, bvalue stays 0 and only the first test can apply.
-                    If (normal.Lv > nvalue) Or _
-                                (normal.Lv <= bvalue) Then
-                        color2 = "COLOR(red):"
+
+                    ' A positive difference is shown with a sign: error Lv 42 and intended Lv 38 give
+                    ' "+4". Zero and negative values print as they are.
+                    Dim val As Integer = error_.Lv - normal.Lv
+                    Dim color2 As String = ""
+                    If sortNum = 2 Then
+                        '色
+                        Dim bvalue As Integer = 0
+                        Dim nvalue As Integer = error_.Lv
+                        If bigger IsNot Nothing Then
+                            bvalue = bigger.Lv
+                        End If
+                        ' Only group 2 can turn red. A row stays plain only when bigger.Lv < normal.Lv
+                        ' <= error_.Lv. Example: bigger 35, error 40: intended 38 is plain, 34 or 41
+                        ' is red. With no bigger, bvalue stays 0 and only the first test can apply.
+                        If (normal.Lv > nvalue) Or _
+                                    (normal.Lv <= bvalue) Then
+                            color2 = "COLOR(red):"
+                        End If
+                    End If
+                    If val > 0 Then
+                        sw.Write("|" & color & color2 & "CENTER:+" & val)
+                    Else
+                        sw.Write("|" & color & color2 & "CENTER:" & val)
                     End If
                 End If
-                If val > 0 Then
-                    sw.Write("|" & color & color2 & "CENTER:+" & val)
-                Else
-                    sw.Write("|" & color & color2 & "CENTER:" & val)
-                End If
-            End If
 
-            ' Description fills the ストック状況 column.
-            sw.Write("|" & color & uato.Description)
+                ' Description fills the ストック状況 column.
+                sw.Write("|" & color & uato.Description)
 
-            sw.Write("|" & vbCrLf)
+                sw.Write("|" & vbCrLf)
 
-            beforeSort = sortNum
-            beforeAstring = beforeAstringPlus
-            beforeString = a.Name & b.Name & error_.Name
+                beforeSort = sortNum
+                beforeAstring = beforeAstringPlus
+                beforeString = a.Name & b.Name & error_.Name
 forContinue:
-        Next
-        sw.WriteLine("#endregion")
-
-        ' Messages are shown after the table is written; the file is still completed.
-        If errorMessages.Count > 0 Then
-            Dim sb As New System.Text.StringBuilder
-            For i As Integer = 0 To errorMessages.Count - 1
-                If i > 0 Then sb.Append(vbCrLf)
-                sb.Append(errorMessages(i))
             Next
-            MessageBox.Show(sb.ToString, My.Application.Info.ProductName, _
-                MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End If
+            If beforeSort <> -1 Then sw.WriteLine("#endregion")
 
-        sw.WriteLine()
-
-        'normans
-        Dim normansSorteds As New SortedDictionary(Of Integer, DDS4DataSet.DevilsRow)
-        Dim normanUnknowns As New Dictionary(Of String, Integer)
-        Dim nmuLvs As New SortedDictionary(Of Integer, Integer)
-        For Each norman As DDS4DataSet.DevilsRow In normans
-            ' This key puts higher levels first, then orders by race index. Example: Lv 30 with
-            ' race index 5 gives 9999 - 3000 - 5 = 6994. When rows share a key only the first is
-            ' kept, while the counts below are kept per name and per level.
-            Dim lv As Integer = 9999 - (norman.Lv * 100) - GetRaceIndex(norman.Race)
-            If Not normansSorteds.ContainsKey(lv) Then
-                normansSorteds.Add(lv, norman)
+            ' Messages are shown after the table is written; the file is still completed.
+            If errorMessages.Count > 0 Then
+                Dim sb As New System.Text.StringBuilder
+                For i As Integer = 0 To errorMessages.Count - 1
+                    If i > 0 Then sb.Append(vbCrLf)
+                    sb.Append(errorMessages(i))
+                Next
+                MessageBox.Show(sb.ToString, My.Application.Info.ProductName, _
+                    MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-            If Not normanUnknowns.ContainsKey(norman.Name) Then
-                normanUnknowns.Add(norman.Name, 1)
-            Else
-                normanUnknowns(norman.Name) += 1
-            End If
-            If Not nmuLvs.ContainsKey(norman.Lv) Then
-                nmuLvs.Add(norman.Lv, 1)
-            Else
-                nmuLvs(norman.Lv) += 1
-            End If
-        Next
-        sw.WriteLine("【ノルン+マッドガッサー=ブラックマリア】")
-        For Each norman As DDS4DataSet.DevilsRow In normansSorteds.Values
-            sw.WriteLine(norman.Race & " " & norman.Name & "(Lv." & norman.Lv & ")" & vbTab & normanUnknowns(norman.Name))
-        Next
-        sw.WriteLine()
 
-        Dim nmlsorts As New SortedDictionary(Of Integer, Integer)
-        For Each lv As Integer In nmuLvs.Keys
-            ' 100 - lv reverses the order so higher levels print first; Lv 45 gets key 55. nmuLvs
-            ' keys are distinct, so Add cannot collide.
-            nmlsorts.Add(100 - lv, lv)
-        Next
-        For Each lv As Integer In nmlsorts.Values
-            sw.WriteLine("Lv." & lv & vbTab & nmuLvs(lv))
-        Next
+            sw.WriteLine()
 
-        sw.Close()
+            'normans
+            Dim normansSorteds As New SortedDictionary(Of Integer, DDS4DataSet.DevilsRow)
+            Dim normanUnknowns As New Dictionary(Of String, Integer)
+            Dim nmuLvs As New SortedDictionary(Of Integer, Integer)
+            For Each norman As DDS4DataSet.DevilsRow In normans
+                ' This key puts higher levels first, then orders by race index. Example: Lv 30 with
+                ' race index 5 gives 9999 - 3000 - 5 = 6994. When rows share a key only the first is
+                ' kept, while the counts below are kept per name and per level.
+                Dim lv As Integer = 9999 - (norman.Lv * 100) - GetRaceIndex(norman.Race)
+                If Not normansSorteds.ContainsKey(lv) Then
+                    normansSorteds.Add(lv, norman)
+                End If
+                If Not normanUnknowns.ContainsKey(norman.Name) Then
+                    normanUnknowns.Add(norman.Name, 1)
+                Else
+                    normanUnknowns(norman.Name) += 1
+                End If
+                If Not nmuLvs.ContainsKey(norman.Lv) Then
+                    nmuLvs.Add(norman.Lv, 1)
+                Else
+                    nmuLvs(norman.Lv) += 1
+                End If
+            Next
+            sw.WriteLine("【ノルン+マッドガッサー=ブラックマリア】")
+            For Each norman As DDS4DataSet.DevilsRow In normansSorteds.Values
+                sw.WriteLine(norman.Race & " " & norman.Name & "(Lv." & norman.Lv & ")" & vbTab & normanUnknowns(norman.Name))
+            Next
+            sw.WriteLine()
+
+            Dim nmlsorts As New SortedDictionary(Of Integer, Integer)
+            For Each lv As Integer In nmuLvs.Keys
+                ' 100 - lv reverses the order so higher levels print first; Lv 45 gets key 55. nmuLvs
+                ' keys are distinct, so Add cannot collide.
+                nmlsorts.Add(100 - lv, lv)
+            Next
+            For Each lv As Integer In nmlsorts.Values
+                sw.WriteLine("Lv." & lv & vbTab & nmuLvs(lv))
+            Next
+
+        Finally
+            sw.Close()
+        End Try
     End Sub
 
 End Class

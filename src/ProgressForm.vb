@@ -55,7 +55,7 @@ Public Class ProgressForm
     Private Sub TotalBackgroundWorker_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
     End Sub
 
-    Private Sub TotalBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+    Private Sub TotalBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
         ' Error is checked first because reading e.Result throws once an error or cancellation is
         ' recorded.
         If e.Error IsNot Nothing Then

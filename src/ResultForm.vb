@@ -75,7 +75,8 @@ Partial Public Class ResultForm
     Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
         Dim MdiForm As MainForm = Me.MdiParent
         ' The row comes from the binding source's Current item, not from e.RowIndex, and it is
-        ' handed to the detail form owned by the parent window.
+        ' handed to the detail form owned by the parent window. An empty result has none.
+        If Me.DevilsBindingSource.Current Is Nothing Then Return
         MdiForm.DetailForm.UpdateDetail(Me.DevilsBindingSource.Current.Row)
     End Sub
 End Class

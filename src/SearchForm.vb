@@ -32,12 +32,11 @@ Public Class SearchForm
             .Add(ResIceComboBox, ResIceCheckBox)
             .Add(ResElectricComboBox, ResElectricCheckBox)
             .Add(ResImpactComboBox, ResImpactCheckBox)
-        End With
-        ' Group 1 gets the five-entry list that ends at 無. Holy and grudge therefore offer the
-        ' shorter scale even though their filter is built by GetResAttributeFilter.
-        With ResControls(1)
             .Add(ResHolyComboBox, ResHolyCheckBox)
             .Add(ResGrudgeComboBox, ResGrudgeCheckBox)
+        End With
+        ' Group 1 gets the five-entry list that ends at 無, for the status ailments.
+        With ResControls(1)
             .Add(ResPoisonComboBox, ResPoisonCheckBox)
             .Add(ResPanicComboBox, ResPanicCheckBox)
             .Add(ResSleepComboBox, ResSleepCheckBox)

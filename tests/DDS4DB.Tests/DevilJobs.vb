@@ -70,6 +70,14 @@ Public Class DevilJobs
             Assert.Equal(devil.SkillA1, d.SkillA1Label.Text)
             Dim learned As DataRow = f.MainDataSet.DevilSkill.Select("Name = '" & devil.Name & "' AND Lv > 0")(0)
             Assert.Equal({CStr(learned("Skill")), CStr(learned("Lv"))}, {d.SkillB1Label.Text, d.LvB1Label.Text})
+
+            ' A header double-click on an empty result leaves the detail window as it was.
+            f.SearchForm.MinLvNumericUpDown.Value = 99
+            f.SearchForm.SearchButton.PerformClick()
+            Assert.Equal(0, source.Count)
+            ' Windows raises the event for a header cell too (Mono's grid throws before raising it).
+            GetType(DDS4DB.ResultForm).GetMethod("DataGridView1_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.ResultForm, New Object() {f.ResultForm.DataGridView1, New DataGridViewCellEventArgs(1, -1)})
+            Assert.Equal(devil.Name, d.NameLabel.Text)
             f.Close()
         End Using
     End Sub

@@ -3,10 +3,11 @@ Imports DevilsRow = DDS4DB.DDS4DataSet.DevilsRow
 Public Class WikiExports
     Private Shared ReadOnly WikiFolder As String = Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location), "Wiki")
 
-    ''' <summary>Starts the program with a Wiki folder beside it, runs one export and reads the file it wrote.</summary>
-    Private Shared Function Export(ByVal item As Func(Of DDS4DB.MainForm, ToolStripMenuItem), ByVal file As String, Optional ByVal encoding As String = "utf-8") As String()
+    ''' <summary>Starts the program with a Wiki folder beside it, runs one export, after the given change to the loaded data, and reads the file it wrote.</summary>
+    Private Shared Function Export(ByVal item As Func(Of DDS4DB.MainForm, ToolStripMenuItem), ByVal file As String, Optional ByVal encoding As String = "utf-8", Optional ByVal change As Action(Of DDS4DB.MainForm) = Nothing) As String()
         Directory.CreateDirectory(WikiFolder)
         Using f As DDS4DB.MainForm = StartMainForm()
+            If change IsNot Nothing Then change(f)
             Assert.True(f.WikiToolStripMenuItem.Visible)
             Assert.True(item(f).Enabled)
             item(f).PerformClick()
@@ -60,6 +61,11 @@ Public Class WikiExports
         Assert.Contains("|~|カハク(14)|ドロップアップ|RIGHT:99|", lines)
         Assert.Contains("|~|BGCOLOR(#eee):タクヒ(29)|BGCOLOR(#eee):|BGCOLOR(#eee):|", lines)
         Assert.Single(lines, Function(l) l.Contains("{ブフ|") OrElse l.EndsWith(":ブフ|BGCOLOR(#fee):RIGHT:2|"))
+
+        ' A listed devil that the devils table lacks is left out of the table.
+        lines = Export(Function(f) f.WikiPluginToolStripMenuItem, "即戦力プラグイン.txt", change:=Sub(f) f.MainDataSet.Devils.FindByName("タクヒ").Name = "タクヒX")
+        Assert.DoesNotContain(lines, Function(l) l.Contains("タクヒ"))
+        Assert.Equal("#endregion", lines.Last())
     End Sub
 
     <Fact>
@@ -79,6 +85,22 @@ Public Class WikiExports
         Dim tally As Integer = Array.IndexOf(lines, "【ノルン+マッドガッサー=ブラックマリア】")
         Assert.Equal({"夜魔 シュウ(Lv.87)" & vbTab & "1", "邪龍 ヴァスキ(Lv.86)" & vbTab & "2", "邪龍 ファフニール(Lv.74)" & vbTab & "1", "",
                       "Lv.87" & vbTab & "1", "Lv.86" & vbTab & "2", "Lv.74" & vbTab & "1"}, lines.Skip(tally + 1))
+
+        ' Without 英傑 results the first region opens without closing one, and an error result
+        ' alone in its race has no neighbour on either side.
+        lines = Export(Function(f) f.WikiErrorToolStripMenuItem, "合体エラー.txt", change:=
+            Sub(f)
+                For Each hero As DataRow In f.MainDataSet.UnitError.Select("EResult IN ('ジャンヌ・ダルク', 'ジークフリード', 'ヨシツネ')")
+                    f.MainDataSet.UnitError.Rows.Remove(hero)
+                Next
+                Dim row As DDS4DB.DDS4DataSet.UnitErrorRow = f.MainDataSet.UnitError.NewUnitErrorRow()
+                row.IsRate = True : row.Lv = 40 : row.MaterialA = "ケルピー" : row.MaterialB = "ショウジョウ" : row.NResult = "サラスヴァティ" : row.EResult = "アスラ" : row.Description = ""
+                f.MainDataSet.UnitError.Rows.Add(row)
+            End Sub)
+        Dim regions As String() = lines.Where(Function(l) l.StartsWith("#region") OrElse l = "#endregion").ToArray()
+        Assert.Equal({"#region(close,屍鬼)", "#region(close,ランダム)", "#region(close,ハズレ)"}, regions.Where(Function(l) l <> "#endregion"))
+        Assert.Equal(Enumerable.Range(0, regions.Length).Select(Function(i) If(i Mod 2 = 0, "#region", "#endregion")), regions.Select(Function(l) l.Split("("c)(0)))
+        Assert.Contains(lines, Function(l) l.Contains("|破壊神 アスラ|CENTER:&color(gray){×<}43&color(gray){<×}|"))
     End Sub
 
     <Fact>
