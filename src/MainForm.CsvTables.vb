@@ -119,7 +119,7 @@ Partial Public Class MainForm
 
             ' Both sides are Integers, so / gives a fractional mean: a stat total of 52 gives
             ' 10.4.
-            DRow.Average = CInt(DRow.STR + DRow.DEX + DRow.INT + DRow.AGI + DRow.LUC) / CInt(5)
+            DRow.Average = (DRow.STR + DRow.DEX + DRow.INT + DRow.AGI + DRow.LUC) / 5
 
             ' There is no separate empty check here; a cell passes only if its exact text is in
             ' CompatibilityList.

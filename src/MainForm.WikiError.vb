@@ -328,9 +328,9 @@ Partial Public Class MainForm
             ' Each share divides by all UnitError rows, but the 英傑 count includes only rows with
             ' IsRate set. Example: 40 rows, 6 英傑 of which 4 are rated, gives 10.0%. With no rows the
             ' division is 0/0 and yields NaN rather than an exception.
-            sw.Write("、英傑" & (CDbl(succeccCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
-            sw.Write("、屍鬼" & (CDbl(unknownCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
-            sw.Write("、スライム" & (CDbl(slimeCount) / CDbl(MainDataSet.UnitError.Rows.Count) * 100).ToString("0.0") & "%")
+            sw.Write("、英傑" & (succeccCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
+            sw.Write("、屍鬼" & (unknownCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
+            sw.Write("、スライム" & (slimeCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
             sw.Write("です(英傑のみ報告された投稿は除外しています)。" & vbCrLf)
             For Each uato As DDS4DataSet.UnitErrorRow In sorteds.Values
                 Dim a As DDS4DataSet.DevilsRow = DirectCast( _

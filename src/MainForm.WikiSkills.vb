@@ -354,7 +354,6 @@ Partial Public Class MainForm
         Dim rowDevil As DDS4DataSet.DevilsRow
         Dim pageHeaderSkill As String
         Dim pageHeaderDevil As String
-        Dim order As String
         Dim rank As Integer
         Dim tmpString As String
         Dim tmpInteger As Integer
@@ -386,8 +385,6 @@ Partial Public Class MainForm
             If rank < 0 Then
                 rank = 99
             End If
-
-            order = SkillRow.DevilsRow.ID.ToString("0000") + rank.ToString("00") + SkillRow.SkillsRow.ID.ToString("0000")
 
             ' Every SkillPlugin row's Name must be a target name, or the Item lookup throws.
             If Not skillDict.Item(SkillRow.Name).ContainsKey(rank) Then

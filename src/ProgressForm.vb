@@ -67,7 +67,7 @@ Public Class ProgressForm
             _result = e.Result
             DialogResult = Windows.Forms.DialogResult.OK
         End If
-        [Close]()
+        Close()
     End Sub
 
 End Class

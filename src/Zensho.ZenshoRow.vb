@@ -48,7 +48,7 @@ Partial Public Class Zensho
             ' An empty skill array gives ReDim _skill(-1), a zero-length array. A Nothing array
             ' throws here.
             ReDim _skill(skill.Length - 1)
-            For i As Integer = 0 To skill.Length - 1 Step 1
+            For i As Integer = 0 To skill.Length - 1
                 ' Each skill ID must exist in list: FindByID returns Nothing for an unknown ID, so
                 ' reading .Name throws. Names keep the order of the IDs, and a repeated ID gives a
                 ' repeated name.
