@@ -89,12 +89,12 @@ Public Class HeroForm
             ")" _
         )
 
-        Dim data As New Dictionary(Of Integer, List(Of String))
-        data.Add(0, New List(Of String))
-        data.Add(1, New List(Of String))
-        data.Add(2, New List(Of String))
-        data.Add(3, New List(Of String))
-        data.Add(4, New List(Of String))
+        Dim noiseGroups As New Dictionary(Of Integer, List(Of String))
+        noiseGroups.Add(0, New List(Of String))
+        noiseGroups.Add(1, New List(Of String))
+        noiseGroups.Add(2, New List(Of String))
+        noiseGroups.Add(3, New List(Of String))
+        noiseGroups.Add(4, New List(Of String))
 
         ' When checked, skills the hero learns later also count as shared, not only its starting
         ' ones.
@@ -104,26 +104,26 @@ Public Class HeroForm
             Dim row As DDS4DataSet.DevilsRow = rows(i)
             Dim srows As DataRow() = MainDataSet.DevilSkill.Select( _
                 "Name = '" & Replace(row.Name, "'", "''") & "' AND Lv = 0")
-            Dim c As Integer = 0
+            Dim noiseCount As Integer = 0
             For Each srow As DDS4DataSet.DevilSkillRow In srows
                 ' When unchecked, restricted skills are skipped and never count as noise.
                 If (Not IsPrivateCheckBox.Checked) And (srow.SkillsRow.IsPrivate) Then
                     Continue For
                 End If
                 ' A candidate's starting skill (Lv = 0) that the hero lacks counts as one noise
-                ' skill, so c is the number of such skills.
+                ' skill, so noiseCount is the number of such skills.
                 If MainDataSet.DevilSkill.Select( _
                     "Name = '" & Replace(Current.Name, "'", "''") & "' AND Skill = '" & Replace(srow.Skill, "'", "''") & "'" & add_filter _
-                    ).Length = 0 Then c += 1
+                    ).Length = 0 Then noiseCount += 1
             Next
-            data(c).Add(row.Name)
+            noiseGroups(noiseCount).Add(row.Name)
         Next
 
         Dim filter As New Text.StringBuilder
         ' The loop bound is inclusive, so a noise setting of 2 shows candidates with 0, 1 or 2
         ' noise skills.
         For i As Integer = 0 To NoiseNumericUpDown.Value
-            For Each name As String In data(i)
+            For Each name As String In noiseGroups(i)
                 If filter.Length > 0 Then filter.Append(" OR ")
                 filter.Append("Name = '" & Replace(name, "'", "''") & "'")
             Next

@@ -251,7 +251,7 @@ Partial Public Class MainForm
 
             'エラー
             Dim sorteds As New SortedDictionary(Of String, DDS4DataSet.UnitErrorRow)
-            Dim succeccCount As Integer = 0
+            Dim successCount As Integer = 0
             Dim unknownCount As Integer = 0
             Dim slimeCount As Integer = 0
             Dim errorMessages As New List(Of String)
@@ -281,7 +281,7 @@ Partial Public Class MainForm
                 Dim sortNum As Integer = 2
                 If entity.Race = "英傑" Then
                     sortNum = 0
-                    If unit.IsRate Then succeccCount += 1
+                    If unit.IsRate Then successCount += 1
                 ElseIf entity.Race = "屍鬼" Then
                     sortNum = 1
                     unknownCount += 1
@@ -312,43 +312,43 @@ Partial Public Class MainForm
                 ' 35, ID 12, row 7 gives "2650012000007". For levels 1 to 100 the fixed widths keep
                 ' string order equal to numeric order. The row index keeps keys unique, so Add never
                 ' meets a duplicate.
-                Dim str As String = _
+                Dim sortKey As String = _
                         sortNum.ToString & _
                         (100 - normal.Lv).ToString("00") & _
                         entity.ID.ToString("0000") & _
                         i.ToString("000000")
-                sorteds.Add(str, unit)
+                sorteds.Add(sortKey, unit)
             Next
             ' -1 matches no group, so the first row always writes a region header.
             Dim beforeSort As Integer = -1
-            Dim beforeAstring As String = ""
-            Dim beforeString As String = ""
+            Dim beforeMergeKey As String = ""
+            Dim beforeRowKey As String = ""
             sw.WriteLine("【合体エラーログ】")
             sw.Write("現在の''報告率''は")
             ' Each share divides by all UnitError rows, but the 英傑 count includes only rows with
             ' IsRate set. Example: 40 rows, 6 英傑 of which 4 are rated, gives 10.0%. With no rows the
             ' division is 0/0 and yields NaN rather than an exception.
-            sw.Write("、英傑" & (succeccCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
+            sw.Write("、英傑" & (successCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
             sw.Write("、屍鬼" & (unknownCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
             sw.Write("、スライム" & (slimeCount / MainDataSet.UnitError.Rows.Count * 100).ToString("0.0") & "%")
             sw.Write("です(英傑のみ報告された投稿は除外しています)。" & vbCrLf)
-            For Each uato As DDS4DataSet.UnitErrorRow In sorteds.Values
+            For Each unit As DDS4DataSet.UnitErrorRow In sorteds.Values
                 Dim a As DDS4DataSet.DevilsRow = DirectCast( _
-                        MainDataSet.Devils.Select("Name = '" & uato.MaterialA & "'")(0), _
+                        MainDataSet.Devils.Select("Name = '" & unit.MaterialA & "'")(0), _
                         DDS4DataSet.DevilsRow)
                 Dim b As DDS4DataSet.DevilsRow = DirectCast( _
-                        MainDataSet.Devils.Select("Name = '" & uato.MaterialB & "'")(0), _
+                        MainDataSet.Devils.Select("Name = '" & unit.MaterialB & "'")(0), _
                         DDS4DataSet.DevilsRow)
                 Dim normal As DDS4DataSet.DevilsRow = DirectCast( _
-                        MainDataSet.Devils.Select("Name = '" & uato.NResult & "'")(0), _
+                        MainDataSet.Devils.Select("Name = '" & unit.NResult & "'")(0), _
                         DDS4DataSet.DevilsRow)
                 Dim error_ As DDS4DataSet.DevilsRow = DirectCast( _
-                        MainDataSet.Devils.Select("Name = '" & uato.EResult & "'")(0), _
+                        MainDataSet.Devils.Select("Name = '" & unit.EResult & "'")(0), _
                         DDS4DataSet.DevilsRow)
-                Dim afterAString As String = a.Name & b.Name & error_.Name
+                Dim rowKey As String = a.Name & b.Name & error_.Name
                 ' Skips a row whose materials and error result equal those of the previous written
                 ' row. Only duplicates that end up adjacent in sort order are dropped.
-                If afterAString = beforeString Then
+                If rowKey = beforeRowKey Then
                     GoTo forContinue
                 End If
 
@@ -395,12 +395,12 @@ Partial Public Class MainForm
 
                 ' Rows with the same group, report level and materials share their first five cells. A
                 ' lone ~ joins a cell to the one above it in the wiki table.
-                Dim beforeAstringPlus As String = _
-                        sortNum & uato.Lv & _
-                        uato.MaterialA & uato.MaterialB
-                If beforeAstringPlus <> beforeAstring Then
+                Dim mergeKey As String = _
+                        sortNum & unit.Lv & _
+                        unit.MaterialA & unit.MaterialB
+                If mergeKey <> beforeMergeKey Then
                     sw.Write( _
-                        "|" & color & "RIGHT:" & uato.Lv)
+                        "|" & color & "RIGHT:" & unit.Lv)
 
                     sw.Write( _
                         "|" & color & WikiErrorDevilName(a) & "&br()" & WikiErrorDevilName(b))
@@ -529,13 +529,13 @@ Partial Public Class MainForm
                 End If
 
                 ' Description fills the ストック状況 column.
-                sw.Write("|" & color & uato.Description)
+                sw.Write("|" & color & unit.Description)
 
                 sw.Write("|" & vbCrLf)
 
                 beforeSort = sortNum
-                beforeAstring = beforeAstringPlus
-                beforeString = a.Name & b.Name & error_.Name
+                beforeMergeKey = mergeKey
+                beforeRowKey = a.Name & b.Name & error_.Name
 forContinue:
             Next
             If beforeSort <> -1 Then sw.WriteLine("#endregion")
@@ -555,8 +555,8 @@ forContinue:
 
             'normans
             Dim normansSorteds As New SortedDictionary(Of Integer, DDS4DataSet.DevilsRow)
-            Dim normanUnknowns As New Dictionary(Of String, Integer)
-            Dim nmuLvs As New SortedDictionary(Of Integer, Integer)
+            Dim normanCounts As New Dictionary(Of String, Integer)
+            Dim normanLvCounts As New SortedDictionary(Of Integer, Integer)
             For Each norman As DDS4DataSet.DevilsRow In normans
                 ' This key puts higher levels first, then orders by race index. Example: Lv 30 with
                 ' race index 5 gives 9999 - 3000 - 5 = 6994. When rows share a key only the first is
@@ -565,31 +565,31 @@ forContinue:
                 If Not normansSorteds.ContainsKey(lv) Then
                     normansSorteds.Add(lv, norman)
                 End If
-                If Not normanUnknowns.ContainsKey(norman.Name) Then
-                    normanUnknowns.Add(norman.Name, 1)
+                If Not normanCounts.ContainsKey(norman.Name) Then
+                    normanCounts.Add(norman.Name, 1)
                 Else
-                    normanUnknowns(norman.Name) += 1
+                    normanCounts(norman.Name) += 1
                 End If
-                If Not nmuLvs.ContainsKey(norman.Lv) Then
-                    nmuLvs.Add(norman.Lv, 1)
+                If Not normanLvCounts.ContainsKey(norman.Lv) Then
+                    normanLvCounts.Add(norman.Lv, 1)
                 Else
-                    nmuLvs(norman.Lv) += 1
+                    normanLvCounts(norman.Lv) += 1
                 End If
             Next
             sw.WriteLine("【ノルン+マッドガッサー=ブラックマリア】")
             For Each norman As DDS4DataSet.DevilsRow In normansSorteds.Values
-                sw.WriteLine(norman.Race & " " & norman.Name & "(Lv." & norman.Lv & ")" & vbTab & normanUnknowns(norman.Name))
+                sw.WriteLine(norman.Race & " " & norman.Name & "(Lv." & norman.Lv & ")" & vbTab & normanCounts(norman.Name))
             Next
             sw.WriteLine()
 
-            Dim nmlsorts As New SortedDictionary(Of Integer, Integer)
-            For Each lv As Integer In nmuLvs.Keys
-                ' 100 - lv reverses the order so higher levels print first; Lv 45 gets key 55. nmuLvs
-                ' keys are distinct, so Add cannot collide.
-                nmlsorts.Add(100 - lv, lv)
+            Dim normanLvSorts As New SortedDictionary(Of Integer, Integer)
+            For Each lv As Integer In normanLvCounts.Keys
+                ' 100 - lv reverses the order so higher levels print first; Lv 45 gets key 55.
+                ' normanLvCounts keys are distinct, so Add cannot collide.
+                normanLvSorts.Add(100 - lv, lv)
             Next
-            For Each lv As Integer In nmlsorts.Values
-                sw.WriteLine("Lv." & lv & vbTab & nmuLvs(lv))
+            For Each lv As Integer In normanLvSorts.Values
+                sw.WriteLine("Lv." & lv & vbTab & normanLvCounts(lv))
             Next
 
         Finally

@@ -96,8 +96,8 @@ Partial Public Class MainForm
                     devilCount += 1
                     Dim hplist As New List(Of Integer)
                     Dim mplist As New List(Of Integer)
-                    Dim hpTmp As New List(Of Integer)
-                    Dim mpTmp As New List(Of Integer)
+                    Dim hpDerived As New List(Of Integer)
+                    Dim mpDerived As New List(Of Integer)
                     For Each HpMp As DDS4DataSet.HpMpRow In updatedata
                         ' Reports with no boost are taken as they are. This loop must run before the
                         ' boosted one so that a derived value equal to a direct report is dropped.
@@ -113,20 +113,20 @@ Partial Public Class MainForm
                             ' Turns a boosted report back into a base value: HP*100/(100+HPRate),
                             ' rounded up. For example, 331 at rate 10 gives 300.9, which becomes 301.
                             Dim hp As Integer = CInt(Math.Ceiling(HpMp.HP * 100 / (100 + HpMp.HPRate)))
-                            If Not hplist.Contains(hp) And Not hpTmp.Contains(hp) Then
-                                hpTmp.Add(hp)
+                            If Not hplist.Contains(hp) And Not hpDerived.Contains(hp) Then
+                                hpDerived.Add(hp)
                             End If
                         End If
                         If HpMp.MPRate > 0 Then
                             Dim mp As Integer = CInt(Math.Ceiling(HpMp.MP * 100 / (100 + HpMp.MPRate)))
-                            If Not mplist.Contains(mp) And Not mpTmp.Contains(mp) Then
-                                mpTmp.Add(mp)
+                            If Not mplist.Contains(mp) And Not mpDerived.Contains(mp) Then
+                                mpDerived.Add(mp)
                             End If
                         End If
                     Next
                     ' Red marks conflicting reports, meaning more than one distinct value across the
                     ' direct and derived lists.
-                    If hplist.Count + hpTmp.Count > 1 Then
+                    If hplist.Count + hpDerived.Count > 1 Then
                         hpHead = "COLOR(red):"
                     End If
                     For Each hp As Integer In hplist
@@ -135,7 +135,7 @@ Partial Public Class MainForm
                         End If
                         hpbuf.Append(hp)
                     Next
-                    For Each hp As Integer In hpTmp
+                    For Each hp As Integer In hpDerived
                         If hpbuf.Length > 0 Then
                             hpbuf.Append("&br()")
                         End If
@@ -144,7 +144,7 @@ Partial Public Class MainForm
                         hpbuf.Append("(" & hp & ")")
                     Next
 
-                    If mplist.Count + mpTmp.Count > 1 Then
+                    If mplist.Count + mpDerived.Count > 1 Then
                         mpHead = "COLOR(red):"
                     End If
                     For Each mp As Integer In mplist
@@ -153,7 +153,7 @@ Partial Public Class MainForm
                         End If
                         mpbuf.Append(mp)
                     Next
-                    For Each mp As Integer In mpTmp
+                    For Each mp As Integer In mpDerived
                         If mpbuf.Length > 0 Then
                             mpbuf.Append("&br()")
                         End If

@@ -79,8 +79,8 @@ Partial Public Class MainForm
         Dim mywriter As StreamWriter
         Dim ary_RankMove As Integer()
         Dim ary_RankCount As Integer()
-        Dim ary_SHC0_Change As Integer()
-        Dim ary_SHC1_Change As Integer()
+        Dim ary_ChangeCount As Integer()
+        Dim ary_RankedChangeCount As Integer()
         Dim ary_Choose As String() '0から見て奇数行だけ色付け
         Dim SkillDBRows As DataRow()
         Dim SkillDBRow As DataRow
@@ -90,7 +90,7 @@ Partial Public Class MainForm
 
         Dim InputSkillRow As DataRow()
         Dim InputSkillRow1 As DataRow
-        Dim InputSkill As Integer
+        Dim SHC As Integer
         Dim InputSkill2 As Integer
         Dim OutputSkill As Integer
         Dim OutputSkill2 As Integer
@@ -122,22 +122,22 @@ Partial Public Class MainForm
         '●変異専用スキル一覧
         Dim SkillRow As DDS4DataSet.SkillsRow
         Dim SkillRow2 As Object
-        Dim SkillNoChangeRows As List(Of DDS4DataSet.SkillsRow)
-        SkillNoChangeRows = New List(Of DDS4DataSet.SkillsRow)
+        Dim SkillChangeOnlyRows As List(Of DDS4DataSet.SkillsRow)
+        SkillChangeOnlyRows = New List(Of DDS4DataSet.SkillsRow)
 
         For Each SkillRow2 In Me.MainDataSet.Skills.Rows
             If (Me.MainDataSet.DevilSkill.Select("Skill = '" & SkillRow2("Name") & "'").Length = 0) Then
-                SkillNoChangeRows.Add(CType(SkillRow2, DDS4DataSet.SkillsRow))
+                SkillChangeOnlyRows.Add(CType(SkillRow2, DDS4DataSet.SkillsRow))
             End If
         Next SkillRow2
 
-        If (SkillNoChangeRows.Count > 0) Then
+        If (SkillChangeOnlyRows.Count > 0) Then
             '出力
             mywriter.WriteLine("【変異専用スキル】")
             mywriter.WriteLine("|MIDDLE:~スキル|>|MIDDLE:~変異させやすいスキル|")
             mywriter.WriteLine("|~|MIDDLE:~SHCなし|MIDDLE:~SHCあり|")
 
-            For Each SkillRow In SkillNoChangeRows
+            For Each SkillRow In SkillChangeOnlyRows
                 mywriter.Write("|" & SkillRow.Item("Name"))
                 ' The first column lists skills one rank below, the second skills two ranks below.
                 ' A rank 10 skill shows rank 9 skills, then rank 8 skills.
@@ -206,15 +206,15 @@ Partial Public Class MainForm
             ' grey.
             mywriter.Write("|" + ary_Choose(1) + "RIGHT:" + i.ToString)
 
-            For InputSkill = 0 To 1
-                mywriter.Write("|" + ary_Choose(InputSkill) + "RIGHT:" + CStr(ary_RankCount(InputSkill)))
-                If (ary_RankCount(InputSkill) = 0) Then
+            For SHC = 0 To 1
+                mywriter.Write("|" + ary_Choose(SHC) + "RIGHT:" + CStr(ary_RankCount(SHC)))
+                If (ary_RankCount(SHC) = 0) Then
                     ' Runs five times. The five "|>" cells merge into the following "-" cell, so
                     ' one dash spans all six move columns.
                     For k = 0 To ary_RankMove.Length - 1 - 1
                         mywriter.Write("|>")
                     Next k
-                    mywriter.Write("|" + ary_Choose(InputSkill) + "CENTER:-")
+                    mywriter.Write("|" + ary_Choose(SHC) + "CENTER:-")
                     ' Moves on to the next SHC value, so the division below never runs with a zero
                     ' count.
                     Continue For
@@ -222,16 +222,16 @@ Partial Public Class MainForm
 
                 For k = 0 To ary_RankMove.Length - 1
 
-                    OutputSkillRows = Me.MainDataSet.SkillChange.Select("InputRank = " + i.ToString + " AND SHC = " + InputSkill.ToString + " AND RankMove = " + ary_RankMove(k).ToString)
+                    OutputSkillRows = Me.MainDataSet.SkillChange.Select("InputRank = " + i.ToString + " AND SHC = " + SHC.ToString + " AND RankMove = " + ary_RankMove(k).ToString)
                     If (OutputSkillRows.Length = 0) Then
-                        mywriter.Write("|" + ary_Choose(InputSkill) + "CENTER:-")
+                        mywriter.Write("|" + ary_Choose(SHC) + "CENTER:-")
                     Else
                         ' Share of this rank's changes that moved by the column's amount: 3 of 12
                         ' prints "25.0%".
-                        mywriter.Write("|" + ary_Choose(InputSkill) + "RIGHT:" + (OutputSkillRows.Length / ary_RankCount(InputSkill) * 100).ToString("0.0") + "%")
+                        mywriter.Write("|" + ary_Choose(SHC) + "RIGHT:" + (OutputSkillRows.Length / ary_RankCount(SHC) * 100).ToString("0.0") + "%")
                     End If
                 Next k
-            Next InputSkill
+            Next SHC
             mywriter.Write("|" + vbCrLf)
         Next i
 
@@ -241,31 +241,31 @@ Partial Public Class MainForm
         mywriter.Write("|" + ary_Choose(1) + "CENTER:" + "計")
 
         'ランク不明も含む
-        ary_SHC0_Change = {Me.MainDataSet.SkillChange.Select("SHC = 0").Length, _
+        ary_ChangeCount = {Me.MainDataSet.SkillChange.Select("SHC = 0").Length, _
                                                   Me.MainDataSet.SkillChange.Select("SHC = 1").Length}
         'ランク不明は除外
-        ary_SHC1_Change = {Me.MainDataSet.SkillChange.Select("InputRank > 2 And InputRank < 21 AND SHC = 0").Length, _
+        ary_RankedChangeCount = {Me.MainDataSet.SkillChange.Select("InputRank > 2 And InputRank < 21 AND SHC = 0").Length, _
                                                   Me.MainDataSet.SkillChange.Select("InputRank > 2 And InputRank < 21 AND SHC = 1").Length}
 
-        ' Both arrays are indexed by SHC (0 or 1). ary_SHC0_Change counts every change;
-        ' ary_SHC1_Change counts only input ranks 3 to 20. Each cell shows the first figure, with
-        ' the second in parentheses.
-        For InputSkill = 0 To 1
-            mywriter.Write("|" + ary_Choose(InputSkill) + "RIGHT:" + ary_SHC0_Change(InputSkill).ToString + "&br()(" + ary_SHC1_Change(InputSkill).ToString + ")")
+        ' Both arrays are indexed by SHC (0 or 1). ary_ChangeCount counts every change;
+        ' ary_RankedChangeCount counts only input ranks 3 to 20. Each cell shows the first figure,
+        ' with the second in parentheses.
+        For SHC = 0 To 1
+            mywriter.Write("|" + ary_Choose(SHC) + "RIGHT:" + ary_ChangeCount(SHC).ToString + "&br()(" + ary_RankedChangeCount(SHC).ToString + ")")
 
             For k = 0 To ary_RankMove.Length - 1
                 'ランク不明も含む
-                OutputSkill = Me.MainDataSet.SkillChange.Select("SHC = " + InputSkill.ToString + " AND RankMove = " + ary_RankMove(k).ToString).Length
+                OutputSkill = Me.MainDataSet.SkillChange.Select("SHC = " + SHC.ToString + " AND RankMove = " + ary_RankMove(k).ToString).Length
                 'ランク不明は除外
-                OutputSkill2 = Me.MainDataSet.SkillChange.Select("InputRank > 2 And InputRank < 21 AND SHC = " + InputSkill.ToString + " AND RankMove = " + ary_RankMove(k).ToString).Length
+                OutputSkill2 = Me.MainDataSet.SkillChange.Select("InputRank > 2 And InputRank < 21 AND SHC = " + SHC.ToString + " AND RankMove = " + ary_RankMove(k).ToString).Length
 
                 ' Integer "/" is floating division here. A zero total gives NaN text instead of an
                 ' exception.
-                mywriter.Write("|" + ary_Choose(InputSkill) + "RIGHT:" +
-                               (OutputSkill / ary_SHC0_Change(InputSkill) * 100).ToString("0.0") + "%&br()(" +
-                               (OutputSkill2 / ary_SHC1_Change(InputSkill) * 100).ToString("0.0") + "%)")
+                mywriter.Write("|" + ary_Choose(SHC) + "RIGHT:" +
+                               (OutputSkill / ary_ChangeCount(SHC) * 100).ToString("0.0") + "%&br()(" +
+                               (OutputSkill2 / ary_RankedChangeCount(SHC) * 100).ToString("0.0") + "%)")
             Next k
-        Next InputSkill
+        Next SHC
 
         mywriter.Write("|" + vbCrLf)
         mywriter.WriteLine()
@@ -355,9 +355,9 @@ Partial Public Class MainForm
         Dim pageHeaderSkill As String
         Dim pageHeaderDevil As String
         Dim rank As Integer
-        Dim tmpString As String
-        Dim tmpInteger As Integer
-        Dim isExist As Boolean
+        Dim devilName As String
+        Dim skillRank As Integer
+        Dim isFirstSkill As Boolean
 
         Dim lastrace As String
         Dim lastdevil As String
@@ -412,8 +412,8 @@ Partial Public Class MainForm
             ' A region opens at the first devil of 妖鳥, 妖精, 堕天使 and フード. Keys must therefore arrive
             ' grouped by race, with these four starting groups in this order. Devils before the first
             ' 妖鳥 fall outside any region, and the last region is closed after the loop.
-            For Each tmpString In skillDict.Keys
-                rowDevil = CType(Me.MainDataSet.Devils.Select("Name = '" + tmpString + "'")(0), DDS4DataSet.DevilsRow)
+            For Each devilName In skillDict.Keys
+                rowDevil = CType(Me.MainDataSet.Devils.Select("Name = '" + devilName + "'")(0), DDS4DataSet.DevilsRow)
                 If lastrace <> rowDevil.Race Then
                     If rowDevil.Race = "妖鳥" Then
                         writer.WriteLine("#region(close,大天使～妖樹)")
@@ -435,16 +435,16 @@ Partial Public Class MainForm
 
                 pageHeaderDevil = ""
                 'スキルが複数ある場合は色を薄桃色に
-                If skillDict.Item(tmpString).Count > 1 Then
+                If skillDict.Item(devilName).Count > 1 Then
                     ' Count is the number of distinct rank groups, not of skills. Several skills at
                     ' one rank leave the row uncoloured.
                     pageHeaderDevil = "BGCOLOR(#fee):"
                     'スキルが一個もない場合は色を灰色に
-                ElseIf skillDict.Item(tmpString).Count = 0 Then
+                ElseIf skillDict.Item(devilName).Count = 0 Then
                     pageHeaderDevil = "BGCOLOR(#eee):"
                 End If
 
-                If skillDict.Item(tmpString).Count = 0 Then
+                If skillDict.Item(devilName).Count = 0 Then
                     If rowDevil.Race <> lastrace Then
                         writer.Write("|CENTER:" + rowDevil.Race)
                     Else
@@ -456,7 +456,7 @@ Partial Public Class MainForm
                     writer.Write("|" + pageHeaderDevil)
                     writer.Write("|" + vbCrLf)
                 Else
-                    For Each tmpInteger In skillDict.Item(tmpString).Keys
+                    For Each skillRank In skillDict.Item(devilName).Keys
                         ' After the first row of a race or devil, "|~" merges the cell with the one
                         ' above. lastrace and lastdevil are updated inside this loop, so a devil's
                         ' later rank rows merge too.
@@ -471,20 +471,20 @@ Partial Public Class MainForm
                             writer.Write("|~")
                         End If
 
-                        isExist = True
-                        For Each tmpString2 As String In skillDict.Item(tmpString).Item(tmpInteger).Values
-                            If isExist Then
+                        isFirstSkill = True
+                        For Each skillName As String In skillDict.Item(devilName).Item(skillRank).Values
+                            If isFirstSkill Then
                                 writer.Write("|" + pageHeaderDevil)
-                                isExist = False
+                                isFirstSkill = False
                             Else
                                 writer.Write("&br()")
                             End If
-                            writer.Write(tmpString2)
-                        Next tmpString2
+                            writer.Write(skillName)
+                        Next skillName
                         ' Only rank 0 prints "？". Rankless skills were mapped to 99 above and print
                         ' 99.
-                        If tmpInteger > 0 Then
-                            writer.Write("|" + pageHeaderDevil + "RIGHT:" + CStr(tmpInteger))
+                        If skillRank > 0 Then
+                            writer.Write("|" + pageHeaderDevil + "RIGHT:" + CStr(skillRank))
                         Else
                             writer.Write("|" + pageHeaderDevil + "RIGHT:？")
                         End If
@@ -492,11 +492,11 @@ Partial Public Class MainForm
 
                         lastrace = rowDevil.Race
                         lastdevil = rowDevil.Name
-                    Next tmpInteger
+                    Next skillRank
                 End If
                 lastrace = rowDevil.Race
                 lastdevil = rowDevil.Name
-            Next tmpString
+            Next devilName
             writer.WriteLine("#endregion")
 
         Finally

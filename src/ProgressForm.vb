@@ -13,8 +13,8 @@ Public Class ProgressForm
         ' This handler runs on a worker thread. It must poll CancellationPending and set e.Cancel,
         ' or a stop request still ends as OK.
         AddHandler BackgroundWorker1.DoWork, doWork
-        AddHandler BackgroundWorker1.ProgressChanged, New ProgressChangedEventHandler(AddressOf TotalBackgroundWorker_ProgressChanged)
-        AddHandler BackgroundWorker1.RunWorkerCompleted, New RunWorkerCompletedEventHandler(AddressOf TotalBackgroundWorker_RunWorkerCompleted)
+        AddHandler BackgroundWorker1.ProgressChanged, New ProgressChangedEventHandler(AddressOf BackgroundWorker1_ProgressChanged)
+        AddHandler BackgroundWorker1.RunWorkerCompleted, New RunWorkerCompletedEventHandler(AddressOf BackgroundWorker1_RunWorkerCompleted)
         MyBase.Text = [text]
         Me.Label1.Text = "データベース読み込み中..."
     End Sub
@@ -52,10 +52,10 @@ Public Class ProgressForm
         BackgroundWorker1.CancelAsync()
     End Sub
 
-    Private Sub TotalBackgroundWorker_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
+    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
     End Sub
 
-    Private Sub TotalBackgroundWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
         ' Error is checked first because reading e.Result throws once an error or cancellation is
         ' recorded.
         If e.Error IsNot Nothing Then

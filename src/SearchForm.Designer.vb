@@ -48,9 +48,9 @@ Partial Class SearchForm
         Me.ResGunLabel = New System.Windows.Forms.Label
         Me.ResGunCheckBox = New System.Windows.Forms.CheckBox
         Me.ResGunComboBox = New System.Windows.Forms.ComboBox
-        Me.ResPhisicLabel = New System.Windows.Forms.Label
-        Me.ResPhisicCheckBox = New System.Windows.Forms.CheckBox
-        Me.ResPhisicComboBox = New System.Windows.Forms.ComboBox
+        Me.ResPhysicLabel = New System.Windows.Forms.Label
+        Me.ResPhysicCheckBox = New System.Windows.Forms.CheckBox
+        Me.ResPhysicComboBox = New System.Windows.Forms.ComboBox
         Me.ClearButton = New System.Windows.Forms.Button
         Me.ResStatusGroupBox = New System.Windows.Forms.GroupBox
         Me.ResColdLabel = New System.Windows.Forms.Label
@@ -197,9 +197,9 @@ Partial Class SearchForm
         Me.ResAttributeGroupBox.Controls.Add(Me.ResGunLabel)
         Me.ResAttributeGroupBox.Controls.Add(Me.ResGunCheckBox)
         Me.ResAttributeGroupBox.Controls.Add(Me.ResGunComboBox)
-        Me.ResAttributeGroupBox.Controls.Add(Me.ResPhisicLabel)
-        Me.ResAttributeGroupBox.Controls.Add(Me.ResPhisicCheckBox)
-        Me.ResAttributeGroupBox.Controls.Add(Me.ResPhisicComboBox)
+        Me.ResAttributeGroupBox.Controls.Add(Me.ResPhysicLabel)
+        Me.ResAttributeGroupBox.Controls.Add(Me.ResPhysicCheckBox)
+        Me.ResAttributeGroupBox.Controls.Add(Me.ResPhysicComboBox)
         Me.ResAttributeGroupBox.Location = New System.Drawing.Point(6, 6)
         Me.ResAttributeGroupBox.Name = "ResAttributeGroupBox"
         Me.ResAttributeGroupBox.Size = New System.Drawing.Size(133, 226)
@@ -410,34 +410,34 @@ Partial Class SearchForm
         Me.ResGunComboBox.Size = New System.Drawing.Size(36, 20)
         Me.ResGunComboBox.TabIndex = 3
         '
-        'ResPhisicLabel
+        'ResPhysicLabel
         '
-        Me.ResPhisicLabel.AutoSize = True
-        Me.ResPhisicLabel.Location = New System.Drawing.Point(6, 23)
-        Me.ResPhisicLabel.Name = "ResPhisicLabel"
-        Me.ResPhisicLabel.Size = New System.Drawing.Size(35, 12)
-        Me.ResPhisicLabel.TabIndex = 2
-        Me.ResPhisicLabel.Text = "物理："
+        Me.ResPhysicLabel.AutoSize = True
+        Me.ResPhysicLabel.Location = New System.Drawing.Point(6, 23)
+        Me.ResPhysicLabel.Name = "ResPhysicLabel"
+        Me.ResPhysicLabel.Size = New System.Drawing.Size(35, 12)
+        Me.ResPhysicLabel.TabIndex = 2
+        Me.ResPhysicLabel.Text = "物理："
         '
-        'ResPhisicCheckBox
+        'ResPhysicCheckBox
         '
-        Me.ResPhisicCheckBox.AutoSize = True
-        Me.ResPhisicCheckBox.Enabled = False
-        Me.ResPhisicCheckBox.Location = New System.Drawing.Point(83, 21)
-        Me.ResPhisicCheckBox.Name = "ResPhisicCheckBox"
-        Me.ResPhisicCheckBox.Size = New System.Drawing.Size(48, 16)
-        Me.ResPhisicCheckBox.TabIndex = 1
-        Me.ResPhisicCheckBox.Text = "以上"
-        Me.ResPhisicCheckBox.UseVisualStyleBackColor = True
+        Me.ResPhysicCheckBox.AutoSize = True
+        Me.ResPhysicCheckBox.Enabled = False
+        Me.ResPhysicCheckBox.Location = New System.Drawing.Point(83, 21)
+        Me.ResPhysicCheckBox.Name = "ResPhysicCheckBox"
+        Me.ResPhysicCheckBox.Size = New System.Drawing.Size(48, 16)
+        Me.ResPhysicCheckBox.TabIndex = 1
+        Me.ResPhysicCheckBox.Text = "以上"
+        Me.ResPhysicCheckBox.UseVisualStyleBackColor = True
         '
-        'ResPhisicComboBox
+        'ResPhysicComboBox
         '
-        Me.ResPhisicComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ResPhisicComboBox.FormattingEnabled = True
-        Me.ResPhisicComboBox.Location = New System.Drawing.Point(41, 18)
-        Me.ResPhisicComboBox.Name = "ResPhisicComboBox"
-        Me.ResPhisicComboBox.Size = New System.Drawing.Size(36, 20)
-        Me.ResPhisicComboBox.TabIndex = 0
+        Me.ResPhysicComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ResPhysicComboBox.FormattingEnabled = True
+        Me.ResPhysicComboBox.Location = New System.Drawing.Point(41, 18)
+        Me.ResPhysicComboBox.Name = "ResPhysicComboBox"
+        Me.ResPhysicComboBox.Size = New System.Drawing.Size(36, 20)
+        Me.ResPhysicComboBox.TabIndex = 0
         '
         'ClearButton
         '
@@ -1189,9 +1189,9 @@ Partial Class SearchForm
     Friend WithEvents MinLvNumericUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents MaxLvNumericUpDown As System.Windows.Forms.NumericUpDown
     Friend WithEvents ResAttributeGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents ResPhisicComboBox As System.Windows.Forms.ComboBox
-    Friend WithEvents ResPhisicCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents ResPhisicLabel As System.Windows.Forms.Label
+    Friend WithEvents ResPhysicComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ResPhysicCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ResPhysicLabel As System.Windows.Forms.Label
     Friend WithEvents ResGrudgeLabel As System.Windows.Forms.Label
     Friend WithEvents ResGrudgeCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents ResGrudgeComboBox As System.Windows.Forms.ComboBox

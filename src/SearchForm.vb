@@ -26,7 +26,7 @@ Public Class SearchForm
         ' Group 0 gets the seven-entry list in Load, which runs up to 反 and 吸. The index of each
         ' dictionary must match the index into the item arrays there.
         With ResControls(0)
-            .Add(ResPhisicComboBox, ResPhisicCheckBox)
+            .Add(ResPhysicComboBox, ResPhysicCheckBox)
             .Add(ResGunComboBox, ResGunCheckBox)
             .Add(ResFireComboBox, ResFireCheckBox)
             .Add(ResIceComboBox, ResIceCheckBox)
@@ -183,7 +183,7 @@ Public Class SearchForm
         SetAttackFilter(filter)
 
         '耐性
-        filter.Append(GetResAttributeFilter("ResPhysic", ResPhisicComboBox.SelectedItem, ResPhisicCheckBox.Checked))
+        filter.Append(GetResAttributeFilter("ResPhysic", ResPhysicComboBox.SelectedItem, ResPhysicCheckBox.Checked))
         filter.Append(GetResAttributeFilter("ResGun", ResGunComboBox.SelectedItem, ResGunCheckBox.Checked))
         filter.Append(GetResAttributeFilter("ResFire", ResFireComboBox.SelectedItem, ResFireCheckBox.Checked))
         filter.Append(GetResAttributeFilter("ResIce", ResIceComboBox.SelectedItem, ResIceCheckBox.Checked))
@@ -571,7 +571,7 @@ Public Class SearchForm
         End If
     End Sub
 
-    Private Sub ResComboBox_SelectedIndexChanged(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs) Handles ResPhisicComboBox.SelectedIndexChanged, _
+    Private Sub ResComboBox_SelectedIndexChanged(ByVal sender As System.Windows.Forms.ComboBox, ByVal e As System.EventArgs) Handles ResPhysicComboBox.SelectedIndexChanged, _
                                                                                                                                      ResGunComboBox.SelectedIndexChanged, _
                                                                                                                                      ResFireComboBox.SelectedIndexChanged, _
                                                                                                                                      ResIceComboBox.SelectedIndexChanged, _
@@ -628,7 +628,7 @@ Public Class SearchForm
         AttackCountComboBox.SelectedIndex = 0
         AttackRangeComboBox.SelectedIndex = 0
 
-        ResPhisicComboBox.SelectedIndex = 0
+        ResPhysicComboBox.SelectedIndex = 0
         ResGunComboBox.SelectedIndex = 0
         ResFireComboBox.SelectedIndex = 0
         ResIceComboBox.SelectedIndex = 0
@@ -639,7 +639,7 @@ Public Class SearchForm
 
         ' Selecting index 0 above only disables these check boxes. They must still be unchecked
         ' here, or the old check would take effect again once a value is chosen.
-        ResPhisicCheckBox.Checked = False
+        ResPhysicCheckBox.Checked = False
         ResGunCheckBox.Checked = False
         ResFireCheckBox.Checked = False
         ResIceCheckBox.Checked = False
