@@ -66,8 +66,8 @@ Public Class SearchForm
                 ' Single quotes are doubled so that a name containing one stays a valid string
                 ' literal in the Select expression. The same escaping is used for every name
                 ' inserted into a filter below.
-                Dim rows As Integer = .MainDataSet.Devils.Select("Race = '" & Replace(.RaceList(i), "'", "''") & "'").Length
-                If rows > 0 Then races.Add(.RaceList(i))
+                Dim devilCount As Integer = .MainDataSet.Devils.Select("Race = '" & Replace(.RaceList(i), "'", "''") & "'").Length
+                If devilCount > 0 Then races.Add(.RaceList(i))
             Next
             RaceComboBox.Items.AddRange(races.ToArray())
             RaceComboBox.SelectedIndex = 0  'デフォルトは空欄
